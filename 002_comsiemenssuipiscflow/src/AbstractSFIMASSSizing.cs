@@ -1,0 +1,172 @@
+namespace com.siemens.sui.pi.sc.flow
+{
+	/// <summary>
+	/// Turns user input into mass-flow sizing parameters and picks neighbouring sensors around a
+	/// preferred one.
+	/// </summary>
+	[global::IKVM.Attributes.SourceFileAttribute(null)]
+	public abstract class AbstractSFIMASSSizing : AbstractSizing
+	{
+		protected internal abstract com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters constructParameters();
+		
+		protected internal abstract void parseParameters(java.util.Map m);
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public AbstractSFIMASSSizing()
+		{
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.List getSmallerPreferredSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] all, com.siemens.sui.pi.sc.flow.data.mass.Sensor preferred)
+		{
+			// Sensors of the preferred sensor's own type are tried first. Only when that type has
+			// fewer than two smaller ones are smaller sensors from the whole list used, with the
+			// same-type ones appended after them.
+			java.util.ArrayList smaller = getSmallerSensors(preferred.getType().getSensors(), preferred);
+			if (((java.util.List) smaller).size() >= 2) {
+				return getEndList(smaller);
+			}
+			java.util.ArrayList all_smaller = getSmallerSensors(all, preferred);
+			((java.util.List) all_smaller).addAll((java.util.Collection) smaller);
+			return getEndList(all_smaller);
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.List getLargerPreferredSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] all, com.siemens.sui.pi.sc.flow.data.mass.Sensor preferred)
+		{
+			java.util.ArrayList larger = getLargerSensors(preferred.getType().getSensors(), preferred);
+			if (((java.util.List) larger).size() >= 2) {
+				return getStartList(larger);
+			}
+			java.util.ArrayList all_larger = getLargerSensors(all, preferred);
+			((java.util.List) all_larger).addAll((java.util.Collection) larger);
+			return getStartList(all_larger);
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.ArrayList getLargerSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] all, com.siemens.sui.pi.sc.flow.data.mass.Sensor preferred)
+		{
+			java.util.ArrayList larger = new java.util.ArrayList(2);
+			for (int i = 0; i < all.Length; i++)
+				
+			{
+				// "Larger" and "smaller" follow Sensor.compareTo. Sensors that compare equal to
+				// the preferred one, including itself, fall in neither list.
+				if (all[i].compareTo(preferred) > 0) {
+					larger.add((object) all[i]);
+				}
+			}
+			return larger;
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.List getStartList(global::java.util.List larger)
+		{
+			// Keeps the first two in list order and only then sorts them, so which two survive
+			// depends on the input order.
+			larger = larger.subList(0, larger.size() <= 2 ? larger.size() : 2);
+			java.util.Collections.sort(larger);
+			return larger;
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.ArrayList getSmallerSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] all, com.siemens.sui.pi.sc.flow.data.mass.Sensor preferred)
+		{
+			java.util.ArrayList smaller = new java.util.ArrayList(2);
+			for (int i = 0; i < all.Length; i++)
+				
+			{
+				if (all[i].compareTo(preferred) < 0) {
+					smaller.add((object) all[i]);
+				}
+			}
+			return smaller;
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		private static global::java.util.List getEndList(global::java.util.List smaller)
+		{
+			// Keeps the last two in list order; a list of five keeps indices 3 and 4, and two or
+			// fewer are kept whole.
+			smaller = smaller.subList(smaller.size() <= 2 ? 0 : smaller.size() - 2, smaller.size());
+			java.util.Collections.sort(smaller);
+			return smaller;
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public override void setParameters(java.util.Map m)
+		{
+			// setLocale must run first; this is checked before any input is read.
+			if (inputLocale == null || outputLocale == null) {
+				string message = "Missing locale. Call setLocale first.";
+				throw new global::java.lang.IllegalStateException(message);
+			}
+			global::java.util.TreeMap treemap;
+			// The copy makes key lookups ignore case. Keys that differ only in case collapse to
+			// one entry, and a null key throws.
+			treemap = new java.util.TreeMap(global::java.lang.String.CASE_INSENSITIVE_ORDER);
+			((java.util.Map) treemap).putAll(m);
+			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters;
+			abstractuserparameters = constructParameters();
+			abstractuserparameters.setUserMinFlowrate(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAMIN"));
+			abstractuserparameters.setUserMaxFlowrate(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAMAX"));
+			abstractuserparameters.setFlowrateUnit(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAUNIT"));
+			abstractuserparameters.setUserMaxPressureDrop(((java.util.Map) treemap).get((object) "MGWK_7MF1002_PREDROPMAX"));
+			abstractuserparameters.setMaxPressureDropUnit(((java.util.Map) treemap).get((object) "MGWK_7MF1002_PREDROPUNIT"));
+			abstractuserparameters.setPreferredSizeID(((java.util.Map) treemap).get((object) "MGWK_7MF1002_SENSSIZE"));
+			// Subclasses read their own keys from the same case-insensitive map after the shared
+			// values are set.
+			parseParameters(treemap);
+			// Completeness is checked before validity, so a missing value is reported as missing
+			// and never as the flowrate range message.
+			if (!abstractuserparameters.isComplete()) {
+				string errormsg = new java.lang.StringBuffer().append("Missing parameters from input").append(abstractuserparameters.getMissingParams()).toString();
+				string message = errormsg;
+				throw new global::java.lang.IllegalArgumentException(message);
+			}
+			if (!abstractuserparameters.isValid()) {
+				string message = lang.@get("input_Error_MaxMinFlowrate");
+				throw new global::java.lang.IllegalArgumentException(message);
+			}
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		protected internal virtual void setParameters(string str1, string str2, com.siemens.sui.pi.sc.flow.data.Unit u1, string str3, com.siemens.sui.pi.sc.flow.data.Unit u2, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
+		{
+			if (inputLocale == null || outputLocale == null) {
+				string message = "Missing locale. Call setLocale first.";
+				throw new global::java.lang.IllegalStateException(message);
+			}
+			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters;
+			abstractuserparameters = constructParameters();
+			abstractuserparameters.setUserMinFlowrate((object) str1);
+			abstractuserparameters.setUserMaxFlowrate((object) str2);
+			abstractuserparameters.setFlowrateUnit(u1);
+			abstractuserparameters.setUserMaxPressureDrop((object) str3);
+			abstractuserparameters.setMaxPressureDropUnit(u2);
+			abstractuserparameters.setPreferredSensor(s);
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		[global::IKVM.Attributes.ThrowsAttribute(new string[] {
+			"java.io.StreamCorruptedException", 
+			"java.io.IOException"})]
+		protected internal override java.io.Reader getIntroductionReader()
+		{
+			return new com.siemens.sui.pi.sc.flow.data.ResourceLoader().openIntroductionMASS(outputLocale);
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		protected internal virtual com.siemens.sui.pi.sc.flow.data.mass.Sensor[] getPreferredSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] sarr, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
+		{
+			// The result holds up to five sensors in this order: up to two smaller, the preferred
+			// one, then up to two larger. For a type whose sensors are stored as A<B<C<D<E with C
+			// preferred, the result is A, B, C, D, E.
+			java.util.ArrayList preferredsensors = new java.util.ArrayList(5);
+			preferredsensors.addAll((java.util.Collection) getSmallerPreferredSensors(sarr, s));
+			preferredsensors.add((object) s);
+			preferredsensors.addAll((java.util.Collection) getLargerPreferredSensors(sarr, s));
+			return (com.siemens.sui.pi.sc.flow.data.mass.Sensor[]) preferredsensors.toArray(new com.siemens.sui.pi.sc.flow.data.mass.Sensor[0]);
+		}
+	}
+}

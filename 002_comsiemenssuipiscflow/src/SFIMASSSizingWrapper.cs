@@ -1,0 +1,94 @@
+namespace com.siemens.sui.pi.sc.flow
+{
+	using java.io;
+	using _Map = java.util.Map;
+	using Locale = java.util.Locale;
+	using Modifiers = IKVM.Attributes.Modifiers;
+	using System.Runtime.CompilerServices;
+	
+	[IKVM.Attributes.SourceFile("SFIMASSSizingWrapper.java")]
+	public class SFIMASSSizingWrapper : AbstractSizing
+	{
+		[MethodImpl(MethodImplOptions.NoInlining)]
+		public SFIMASSSizingWrapper()
+		{
+		}
+		
+		/// <summary>
+		/// The setting is stored on this wrapper so that a sizer created later gets it, and it is
+		/// also passed to any sizer already present.
+		/// </summary>
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public override void  setLocale(java.util.Locale l1, java.util.Locale l2, bool b)
+		{
+			int useLocale = b?1:0;
+			base.setLocale(l1, l2, useLocale != 0);
+			if (sizer != null)
+			{
+                sizer.setLocale(l1, l2, useLocale != 0);
+			}
+		}
+		
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public override void  setParameters(_Map m)
+		{
+			// The application type key is mandatory. Without it, no concrete sizer can be chosen.
+			if (!m.containsKey("MGWK_7MF1002_APPTYPE"))
+			{
+                string tempString = "Missing MGWK_7MF1002_APPTYPE key.";
+
+                throw new java.lang.IllegalArgumentException(tempString);
+			}
+			
+			string str = m.@get("MGWK_7MF1002_APPTYPE").ToString();
+			
+			// "LI" selects liquid sizing and "GA" selects gas sizing, ignoring case. Any other
+			// value is rejected.
+			if (str.Equals("LI", System.StringComparison.OrdinalIgnoreCase))
+			{
+				sizer = new SFIMASSSizingLiquid();
+			}
+            else if (str.Equals("GA", System.StringComparison.OrdinalIgnoreCase))
+			{
+				sizer = new SFIMASSSizingGas();
+			}
+			else
+			{
+                string tempString = new java.lang.StringBuffer().append("Invalid value for MGWK_7MF1002_APPTYPE key: ").append(str).toString();
+
+                throw new java.lang.IllegalArgumentException(tempString);
+			}
+			
+			// The locale is passed on before the parameters so the new sizer reads them with these
+			// settings. Each call replaces the previous sizer.
+			sizer.setLocale(inputLocale, outputLocale, useLocaleForNumbers);
+			sizer.setParameters(m);
+
+
+		}
+
+
+        [MethodImpl(MethodImplOptions.NoInlining)]
+		public override _Map getOverview()
+		{
+			// setParameters must have run first, or no sizer exists.
+			return sizer.getOverview();
+		}
+		
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public override _Map getDetails(_Map m)
+		{
+
+			return sizer.getDetails(m);
+		}
+		
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+        [IKVM.Attributes.Throws(new string[] { "java.io.StreamCorruptedException", "java.io.IOException" })]
+		protected internal override java.io.Reader getIntroductionReader()
+		{
+			return sizer.getIntroductionReader();
+		}
+		
+		private AbstractSizing sizer;
+	}
+}

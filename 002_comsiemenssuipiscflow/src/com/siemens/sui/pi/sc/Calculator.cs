@@ -1,0 +1,16 @@
+namespace com.siemens.sui.pi.sc
+{
+	/// <summary>
+	/// Common entry points of a sizing calculator. setLocale comes before setParameters, which
+	/// comes before getOverview and getDetails.
+	/// </summary>
+	public interface Calculator
+	{
+		void setLocale(java.util.Locale l1, java.util.Locale l2);
+		void setLocale(java.util.Locale l1, java.util.Locale l2, bool b);
+		void setParameters(java.util.Map m);
+		void setDatabaseConnection(java.sql.Connection c);
+		java.util.Map getOverview();
+		java.util.Map getDetails(java.util.Map m);
+	}
+}
