@@ -3,7 +3,7 @@ using com.siemens.sui.pi.sc.flow.data;
 using com.siemens.sui.pi.sc.flow.data.mass;
 using com.siemens.sui.pi.sc.flow.mass.result;
 using com.siemens.sui.pi.sc.flow.qfunctions;
-using Util = com.siemens.sui.pi.sc.flow.system.Util;
+using Util = com.siemens.sui.pi.sc.flow.Util;
 
 namespace com.siemens.sui.pi.sc.flow.mass
 {

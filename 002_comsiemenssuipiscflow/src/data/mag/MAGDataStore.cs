@@ -144,7 +144,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 			int obfucated = b ? 1 : 0;
 			java.lang.StringBuffer jvmstr = new java.lang.StringBuffer();
 			{
-				if (obfucated == 0 || com.siemens.sui.pi.sc.flow.Branding.getInstance().allowMAG()) {
+				if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAG()) {
 					jvmstr.append("MAG Data:\n");
 					jvmstr.append("  Sensors:");
 					// Sensors are reached through their types, so a sensor added with insertSensor
@@ -153,12 +153,12 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 						
 					{
 						SensorType obj = sensorTypes[i];
-						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.Branding.getInstance().allowMAGSensorType(obj)) {
+						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensorType(obj)) {
 							jvmstr.append("\n    ").append(obj.getId()).append(". ").append((object) obj).append(':');
 							for (int j = 0; j < obj.getSensors().Length; j++)
 								
 							{
-								if (obfucated == 0 || com.siemens.sui.pi.sc.flow.Branding.getInstance().allowMAGSensor(obj.getSensors()[j])) {
+								if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensor(obj.getSensors()[j])) {
 									jvmstr.append("\n      ").append((object) obj.getSensors()[j]);
 								}
 							}
@@ -168,7 +168,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 					for (int i0 = 0; i0 < transmitters.Length; i0++)
 						
 					{
-						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.Branding.getInstance().allowMAGTransmitter(transmitters[i0])) {
+						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGTransmitter(transmitters[i0])) {
 							jvmstr.append("\n    ").append((object) transmitters[i0]);
 						}
 					}

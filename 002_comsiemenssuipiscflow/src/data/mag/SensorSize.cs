@@ -7,7 +7,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 	/// Serializable with a fixed serialVersionUID; renaming or retyping the fields changes the
 	/// stored form.
 	/// </summary>
-	public class SensorSize : java.io.Serializable.__Interface
+	public class SensorSize : java.lang.Object, java.io.Serializable.__Interface
 	{
 		private int id;
 

@@ -1,5 +1,5 @@
 using Object = java.lang.Object;
-using NumberHandler = com.siemens.sui.pi.sc.flow.data.NumberHandler;
+using NumberHandler = com.siemens.sui.pi.sc.flow.NumberHandler;
 using AbstractUserParameters = com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters;
 namespace com.siemens.sui.pi.sc.flow.mass.result
 {

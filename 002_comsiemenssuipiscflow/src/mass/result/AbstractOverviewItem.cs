@@ -1,5 +1,5 @@
 using java.lang;
-using NumberHandler = com.siemens.sui.pi.sc.flow.data.NumberHandler;
+using NumberHandler = com.siemens.sui.pi.sc.flow.NumberHandler;
 using Sensor = com.siemens.sui.pi.sc.flow.data.mass.Sensor;
 using AbstractUserParameters = com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters;
 namespace com.siemens.sui.pi.sc.flow.mass.result

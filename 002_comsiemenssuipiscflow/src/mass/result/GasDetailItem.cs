@@ -1,7 +1,7 @@
-using NumberHandler = com.siemens.sui.pi.sc.flow.data.NumberHandler;
+using NumberHandler = com.siemens.sui.pi.sc.flow.NumberHandler;
 using UnitType = com.siemens.sui.pi.sc.flow.data.UnitType;
 using GasUserParameters = com.siemens.sui.pi.sc.flow.mass.GasUserParameters;
-using Util = com.siemens.sui.pi.sc.flow.system.Util;
+using Util = com.siemens.sui.pi.sc.flow.Util;
 namespace com.siemens.sui.pi.sc.flow.mass.result
 {
 	public class GasDetailItem:AbstractDetailItem

@@ -1,8 +1,5 @@
 namespace com.siemens.sui.pi.sc.flow.mass.result
 {
-	using com.siemens.sui.efv.calctool;
-	using com.siemens.sui.efv.files;
-	using com.siemens.sui.sc.util;
 	using com.siemens.sui.pi.sc.flow.data;
 	using com.siemens.sui.pi.sc.flow.data.mass;
 	using java.lang;
