@@ -97,6 +97,25 @@ namespace java.io
 		}
 	}
 
+	public class FileInputStream : InputStream
+	{
+		public FileInputStream(File file) : base(Open(file))
+		{
+		}
+
+		private static System.IO.Stream Open(File file)
+		{
+			try
+			{
+				return new System.IO.FileStream(file.getPath(), System.IO.FileMode.Open, System.IO.FileAccess.Read);
+			}
+			catch (System.Exception e) when (e is System.IO.IOException || e is System.UnauthorizedAccessException)
+			{
+				throw new IOException(e.Message);
+			}
+		}
+	}
+
 	public abstract class Reader : lang.Object
 	{
 		/// <summary>Fills the buffer from its start; returns the count read, or -1 at the end.</summary>
