@@ -371,7 +371,7 @@ Me.lblMsg_End.BackColor = System.Drawing.Color.Transparent
 Me.lblMsg_End.Cursor = System.Windows.Forms.Cursors.Default
 Me.lblMsg_End.Font = New System.Drawing.Font("Arial", 9.75!)
 Me.lblMsg_End.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblMsg_End.Location = New System.Drawing.Point(8, 384)
+Me.lblMsg_End.Location = New System.Drawing.Point(8, 408)
 Me.lblMsg_End.MaximumSize = New System.Drawing.Size(780, 0)
 Me.lblMsg_End.Name = "lblMsg_End"
 Me.lblMsg_End.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -620,7 +620,6 @@ Me._lblError_Min_5.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_5.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_5.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_5, CType(5, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_5, CType(5, Short))
 Me._lblError_Min_5.Location = New System.Drawing.Point(500, 301)
 Me._lblError_Min_5.Name = "_lblError_Min_5"
 Me._lblError_Min_5.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -636,7 +635,6 @@ Me._lblMeter_Min_Flowrate_5.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_5.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_5.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_5.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_5, CType(5, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_5, CType(5, Short))
 Me._lblMeter_Min_Flowrate_5.Location = New System.Drawing.Point(270, 301)
 Me._lblMeter_Min_Flowrate_5.Name = "_lblMeter_Min_Flowrate_5"
@@ -654,7 +652,6 @@ Me._lblError_Min_4.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_4.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_4.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_4, CType(4, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_4, CType(4, Short))
 Me._lblError_Min_4.Location = New System.Drawing.Point(500, 277)
 Me._lblError_Min_4.Name = "_lblError_Min_4"
 Me._lblError_Min_4.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -670,7 +667,6 @@ Me._lblMeter_Min_Flowrate_4.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_4.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_4.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_4.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_4, CType(4, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_4, CType(4, Short))
 Me._lblMeter_Min_Flowrate_4.Location = New System.Drawing.Point(270, 277)
 Me._lblMeter_Min_Flowrate_4.Name = "_lblMeter_Min_Flowrate_4"
@@ -688,7 +684,6 @@ Me._lblError_Min_3.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_3.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_3.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_3, CType(3, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_3, CType(3, Short))
 Me._lblError_Min_3.Location = New System.Drawing.Point(500, 253)
 Me._lblError_Min_3.Name = "_lblError_Min_3"
 Me._lblError_Min_3.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -704,7 +699,6 @@ Me._lblMeter_Min_Flowrate_3.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_3.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_3.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_3.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_3, CType(3, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_3, CType(3, Short))
 Me._lblMeter_Min_Flowrate_3.Location = New System.Drawing.Point(270, 253)
 Me._lblMeter_Min_Flowrate_3.Name = "_lblMeter_Min_Flowrate_3"
@@ -722,7 +716,6 @@ Me._lblError_Min_2.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_2.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_2.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_2, CType(2, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_2, CType(2, Short))
 Me._lblError_Min_2.Location = New System.Drawing.Point(500, 229)
 Me._lblError_Min_2.Name = "_lblError_Min_2"
 Me._lblError_Min_2.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -738,7 +731,6 @@ Me._lblMeter_Min_Flowrate_2.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_2.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_2.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_2.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_2, CType(2, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_2, CType(2, Short))
 Me._lblMeter_Min_Flowrate_2.Location = New System.Drawing.Point(270, 229)
 Me._lblMeter_Min_Flowrate_2.Name = "_lblMeter_Min_Flowrate_2"
@@ -756,7 +748,6 @@ Me._lblError_Min_1.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_1.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_1.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_1, CType(1, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_1, CType(1, Short))
 Me._lblError_Min_1.Location = New System.Drawing.Point(500, 205)
 Me._lblError_Min_1.Name = "_lblError_Min_1"
 Me._lblError_Min_1.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -772,7 +763,6 @@ Me._lblMeter_Min_Flowrate_1.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_1.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_1.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_1.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_1, CType(1, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_1, CType(1, Short))
 Me._lblMeter_Min_Flowrate_1.Location = New System.Drawing.Point(270, 205)
 Me._lblMeter_Min_Flowrate_1.Name = "_lblMeter_Min_Flowrate_1"
@@ -790,7 +780,6 @@ Me._lblError_Min_0.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblError_Min_0.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblError_Min_0.ForeColor = System.Drawing.SystemColors.ControlText
 Me.lblError_Min.SetIndex(Me._lblError_Min_0, CType(0, Short))
-Me.lblMeter_Min_Flowrate.SetIndex(Me._lblError_Min_0, CType(0, Short))
 Me._lblError_Min_0.Location = New System.Drawing.Point(500, 181)
 Me._lblError_Min_0.Name = "_lblError_Min_0"
 Me._lblError_Min_0.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -806,7 +795,6 @@ Me._lblMeter_Min_Flowrate_0.BackColor = System.Drawing.Color.LightGray
 Me._lblMeter_Min_Flowrate_0.Cursor = System.Windows.Forms.Cursors.Default
 Me._lblMeter_Min_Flowrate_0.Font = New System.Drawing.Font("Arial", 9.75!)
 Me._lblMeter_Min_Flowrate_0.ForeColor = System.Drawing.SystemColors.ControlText
-Me.lblError_Min.SetIndex(Me._lblMeter_Min_Flowrate_0, CType(0, Short))
 Me.lblMeter_Min_Flowrate.SetIndex(Me._lblMeter_Min_Flowrate_0, CType(0, Short))
 Me._lblMeter_Min_Flowrate_0.Location = New System.Drawing.Point(270, 181)
 Me._lblMeter_Min_Flowrate_0.Name = "_lblMeter_Min_Flowrate_0"

@@ -32,6 +32,10 @@ Public Class DetailScreenTests
                                             End Sub, input.cmdNext, overview)
                      Assert.Equal("Standard transmitter DN 25 / 1""", overview.lblProduct_Ver(0).Text)
                      Assert.Equal("Precision transmitter DN 25 / 1""", overview.lblProduct_Ver(1).Text)
+                     Assert.Equal("0.88 m3/h", overview.lblMeter_Min_Flowrate(0).Text)
+                     Assert.Equal("5.66 m/s", overview.lblVelocity_Max(0).Text)
+                     Assert.Equal("± 0.58 %", overview.lblError_Min(0).Text)
+                     Assert.Equal("± 0.42 %", overview.lblError_Max(0).Text)
                      Click(overview.lblAccept(1))
                      Dim details = Forms.frmMAGPressDrop
                      WaitFor(Function() details.Visible, "MAG details")
