@@ -192,10 +192,6 @@ namespace java.io
 
 		public ObjectInputStream(InputStream input)
 		{
-			if (input == null)
-			{
-				throw new System.NullReferenceException("input");
-			}
 			this.input = input;
 		}
 

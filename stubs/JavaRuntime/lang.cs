@@ -357,11 +357,7 @@ namespace java.lang
 			{
 				return 1 / d < 0 ? "-0.0" : "0.0";
 			}
-			string r = d.ToString("E16", CultureInfo.InvariantCulture);
-			if (double.Parse(d.ToString("R", CultureInfo.InvariantCulture), CultureInfo.InvariantCulture) == d)
-			{
-				r = d.ToString("R", CultureInfo.InvariantCulture);
-			}
+			string r = d.ToString("R", CultureInfo.InvariantCulture);
 			string sign = r.StartsWith("-") ? "-" : "";
 			r = r.TrimStart('-');
 			int exponent = 0;
