@@ -76,43 +76,32 @@ namespace java.io
 		{
 			return path;
 		}
-	}
 
-	public class FileOutputStream : OutputStream
-	{
-		public FileOutputStream(File file) : base(Open(file))
-		{
-		}
-
-		private static System.IO.Stream Open(File file)
+		/// <summary>Opens the file; a failure is reported as java.io.IOException.</summary>
+		internal System.IO.Stream open(System.IO.FileMode mode, System.IO.FileAccess access)
 		{
 			try
 			{
-				return new System.IO.FileStream(file.getPath(), System.IO.FileMode.Create, System.IO.FileAccess.Write);
+				return new System.IO.FileStream(path, mode, access);
 			}
 			catch (System.Exception e) when (e is System.IO.IOException || e is System.UnauthorizedAccessException)
 			{
 				throw new IOException(e.Message);
 			}
+		}
+	}
+
+	public class FileOutputStream : OutputStream
+	{
+		public FileOutputStream(File file) : base(file.open(System.IO.FileMode.Create, System.IO.FileAccess.Write))
+		{
 		}
 	}
 
 	public class FileInputStream : InputStream
 	{
-		public FileInputStream(File file) : base(Open(file))
+		public FileInputStream(File file) : base(file.open(System.IO.FileMode.Open, System.IO.FileAccess.Read))
 		{
-		}
-
-		private static System.IO.Stream Open(File file)
-		{
-			try
-			{
-				return new System.IO.FileStream(file.getPath(), System.IO.FileMode.Open, System.IO.FileAccess.Read);
-			}
-			catch (System.Exception e) when (e is System.IO.IOException || e is System.UnauthorizedAccessException)
-			{
-				throw new IOException(e.Message);
-			}
 		}
 	}
 
