@@ -21,12 +21,13 @@ namespace com.siemens.sui.pi.sc.flow
 		{
 			// Sensors of the preferred sensor's own type are tried first. Only when that type has
 			// fewer than two smaller ones are smaller sensors from the whole list used, with the
-			// same-type ones appended after them.
+			// same-type ones moved after them.
 			java.util.ArrayList smaller = getSmallerSensors(preferred.getType().getSensors(), preferred);
 			if (((java.util.List) smaller).size() >= 2) {
 				return getEndList(smaller);
 			}
 			java.util.ArrayList all_smaller = getSmallerSensors(all, preferred);
+			((java.util.List) all_smaller).removeAll((java.util.Collection) smaller);
 			((java.util.List) all_smaller).addAll((java.util.Collection) smaller);
 			return getEndList(all_smaller);
 		}
@@ -39,6 +40,8 @@ namespace com.siemens.sui.pi.sc.flow
 				return getStartList(larger);
 			}
 			java.util.ArrayList all_larger = getLargerSensors(all, preferred);
+			// Same-type ones already in the list keep their place; only the others are appended.
+			((java.util.List) larger).removeAll((java.util.Collection) all_larger);
 			((java.util.List) all_larger).addAll((java.util.Collection) larger);
 			return getStartList(all_larger);
 		}

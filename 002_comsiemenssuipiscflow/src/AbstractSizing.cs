@@ -153,6 +153,7 @@ namespace com.siemens.sui.pi.sc.flow
                         {
                             introduction = new java.lang.StringBuffer().append(introduction).append(new string(array, 0, count)).toString();
                         }
+                        reader.close();
                     }
                 }
                 catch (java.io.StreamCorruptedException ex)

@@ -12,6 +12,12 @@ namespace com.siemens.sui.pi.sc.flow
 			for (int i = 0; i < java.lang.String.instancehelper_length(str); i++)
 			{
 				int c = java.lang.String.instancehelper_charAt(str, i);
+				// A surrogate pair is one character outside the basic plane and gets one reference.
+				if (char.IsSurrogatePair(str, i))
+				{
+					c = char.ConvertToUtf32(str, i);
+					i++;
+				}
 				// Every char above 127 becomes a decimal reference, e.g. 'é' (233) becomes &#233;,
 				// so the output stays ASCII.
 				if (c > 127)

@@ -249,7 +249,7 @@ namespace com.siemens.sui.pi.sc.flow
 			resultMap.put("Viscosity", number.formatMeaning(@params.getViscosityDynamicUnit().convertTo(@params.getSIViscosityDynamic()), 2) + " " + @params.getViscosityDynamicUnit().getName());
 			resultMap.put("OperatingPressure", number.format(@params.getUserPressure()) + " " + @params.getPressureUnit().getName());
 			resultMap.put("SoundSpeed", number.formatMeaning(Sizing.soundSpeed(@params), 2) + " m/s");
-			resultMap.put("Temperature", number.formatMeaning(@params.getUserTemperature(), 2) + " " + @params.getTemperatureUnit().getName());
+			resultMap.put("Temperature", number.format(@params.getUserTemperature()) + " " + @params.getTemperatureUnit().getName());
 			resultMap.put("CalculationType", "gas");
 			resultMap.put("Version", AbstractSizing.getVersion());
 			return resultMap;

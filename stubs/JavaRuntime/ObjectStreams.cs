@@ -52,9 +52,15 @@ namespace java.io
 
 		public void close()
 		{
-			writer.WriteEndElement();
-			writer.Dispose();
-			output.close();
+			try
+			{
+				writer.WriteEndElement();
+				writer.Dispose();
+			}
+			finally
+			{
+				output.close();
+			}
 		}
 
 		private void Write(object value, string name)

@@ -38,6 +38,8 @@ namespace java.util
 
 		bool addAll(Collection c);
 
+		bool removeAll(Collection c);
+
 		List subList(int from, int to);
 
 		object[] toArray(object[] a);
@@ -187,6 +189,12 @@ namespace java.util
 				add(obj);
 			}
 			return c.size() > 0;
+		}
+
+		public bool removeAll(Collection c)
+		{
+			object[] removed = c.toArray();
+			return items.RemoveAll(obj => System.Array.Exists(removed, other => JavaEquality.Instance.Equals(obj, other))) > 0;
 		}
 
 		/// <summary>A copy of the range, not a view: the library only reads and sorts it.</summary>

@@ -2,6 +2,7 @@ using System;
 using System.IO;
 using com.siemens.sui.pi.sc.flow;
 using com.siemens.sui.pi.sc.flow.data;
+using com.siemens.sui.pi.sc.flow.mass;
 using com.siemens.sui.pi.sc.flow.mag.result;
 using com.siemens.sui.pi.sc.flow.mass.result;
 using Xunit;
@@ -79,6 +80,13 @@ namespace LibraryTests
 			Assert.Equal("1.00", ((DetailItem)Rows(details, "SelectedLinFlowRange").get(0)).getFlowrate());
 			Assert.Equal("Accuracy: 0.4% ± 1.0 mm/s", details.get("Accuracy_Msg"));
 			Assert.False(details.containsKey("High_Velocity_Msg"));
+
+			// A maximum velocity of 15 ft/s (4.57 m/s) is below DN 25's 5.66 m/s.
+			sizer.setParameters("1", "10", units.findUnitByName("Nm3/h"), "", "15", units.findUnitByName("ft/s"),
+				DataStore.getInstance().getMagData().getSensorTypeByName("MAG3100"), null);
+			OverviewItem limited = (OverviewItem)Rows(sizer.getOverview(), "Overview").get(0);
+			Assert.Equal("18.57 ft/s", limited.getVelocity_Max());
+			Assert.False(limited.isAcceptable());
 		}
 
 		[Fact]
@@ -136,6 +144,19 @@ namespace LibraryTests
 			Assert.Equal("1,000.00", last.getFlowrate());
 			Assert.Equal("26,006", last.getReynoldNo());
 			Assert.Equal(12, Rows(details, "ExpFlowRange").size());
+
+			// Standard DN 10 has one smaller sensor of its type, DN 6, which is also the only
+			// smaller one overall: it is listed once.
+			java.util.Map preferred = Liquid("10", "100");
+			preferred.put("MGWK_7MF1002_SENSSIZE", "110");
+			sizer.setParameters(preferred);
+			rows = Rows(sizer.getOverview(), "Overview");
+			int[] ids = new int[rows.size()];
+			for (int i = 0; i < ids.Length; i++)
+			{
+				ids[i] = ((LiquidOverviewItem)rows.get(i)).getSensorID();
+			}
+			Assert.Equal(new[] { 106, 110, 115, 125 }, ids);
 		}
 
 		[Fact]
@@ -157,6 +178,20 @@ namespace LibraryTests
 			Assert.Equal(java.lang.Boolean.FALSE, details.get("FlowVelocityWarningHighlight"));
 			Assert.Equal("The Mach number should not exceed 0.30.\nMach number = flow velocity / speed of sound.", details.get("FlowVelocityWarning"));
 			Assert.Equal(12, Rows(details, "LogFlowRange").size());
+
+			// Parameters filled in directly without a temperature unit are incomplete.
+			GasUserParameters incomplete = new GasUserParameters(sizer.getParameters().getNumberHandler(), sizer.getParameters().getLanguage());
+			incomplete.setGas("1");
+			incomplete.setUserMinFlowrate("10");
+			incomplete.setUserMaxFlowrate("100");
+			incomplete.setFlowrateUnit(KgPerHour);
+			incomplete.setUserMaxPressureDrop("0.5");
+			incomplete.setMaxPressureDropUnit(Bar);
+			incomplete.setUserPressure("10");
+			incomplete.setPressureUnit(Bar);
+			incomplete.setUserTemperature("20");
+			Assert.False(incomplete.isComplete());
+			Assert.Equal(", TemperatureUnit", incomplete.getMissingParams());
 		}
 
 		[Fact]

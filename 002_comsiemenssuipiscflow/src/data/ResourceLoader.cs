@@ -27,13 +27,21 @@ namespace com.siemens.sui.pi.sc.flow.data
 			{
 				f = new java.io.File(str);
 				objoutputstream = new java.io.ObjectOutputStream(new java.io.FileOutputStream(f));
-				objoutputstream.writeObject((object) ds);
-				objoutputstream.close();
+				try
+				{
+					objoutputstream.writeObject((object) ds);
+				}
+				finally
+				{
+					objoutputstream.close();
+				}
 				java.lang.System.@out.println(new java.lang.StringBuffer().append("Data written to: ").append(f.getPath()).toString());
 			}
 			catch (java.io.IOException ioexception)
 			{
 				java.lang.Throwable.instancehelper_printStackTrace((global::System.Exception) ioexception);
+				string s = new java.lang.StringBuffer().append("Unable to write data file: ").append(java.lang.Throwable.instancehelper_toString((global::System.Exception) ioexception)).toString();
+				throw new global::java.lang.IllegalStateException(s);
 			}
 		}
 		

@@ -95,7 +95,7 @@ namespace com.siemens.sui.pi.sc.flow.mag
 				item.setAcceptable(false);
 			}
 			else if (((java.lang.Object) up.getMinAccuracy() != null && Util.round(errorMax.doubleValue(), 2) > up.getMinAccuracy().doubleValue())
-					 || ((java.lang.Object) up.getSIMaxVelocity() != null && (Util.round(nominalVelocityMin, 2) > up.getSIMaxVelocity().doubleValue() || Util.round(nominalVelocityMax, 2) > up.getUserMaxVelocity().doubleValue())))
+					 || ((java.lang.Object) up.getSIMaxVelocity() != null && (Util.round(nominalVelocityMin, 2) > up.getSIMaxVelocity().doubleValue() || Util.round(nominalVelocityMax, 2) > up.getSIMaxVelocity().doubleValue())))
 				item.setAcceptable(false);
 			else if (Util.round(velocityMax, 1) > sensor.getType().getMaxVelocity())
 				item.setAcceptable(false);

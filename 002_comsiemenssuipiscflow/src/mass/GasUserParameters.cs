@@ -344,23 +344,25 @@ namespace com.siemens.sui.pi.sc.flow.mass {
         }
 
         public override bool isComplete() {
-            // Pressure unit is checked but temperature unit is not, even though getSITemperature
-            // dereferences it.
+            // Each value is checked together with its unit, which the SI getters dereference.
             bool b = base.isComplete()
             && userTemperature != null
+            && temperatureUnit != null
             && userPressure != null
             && pressureUnit != null;
             // A catalogue gas needs only a normal density, and only when its record has none; a
             // custom gas needs every property that would otherwise come from the catalogue.
             if(gas != null) {
                 if(gas.getDensity() == null) {
-                    b = b && userDensityNorm != null;
+                    b = b && userDensityNorm != null && densityNormUnit != null;
                 }
             }
             else {
                 b = b
                 && userDensityOperating != null
+                && densityOperatingUnit != null
                 && userViscosityOperating != null
+                && viscosityOperatingUnit != null
                 && userIsoExp != null
                 && gasName != null;
             }
@@ -372,6 +374,9 @@ namespace com.siemens.sui.pi.sc.flow.mass {
             if(userTemperature == null) {
                 s += ", Temperature";
             }
+            if(temperatureUnit == null) {
+                s += ", TemperatureUnit";
+            }
             if(userPressure == null) {
                 s += ", Pressure";
             }
@@ -382,6 +387,9 @@ namespace com.siemens.sui.pi.sc.flow.mass {
                 if(gas.getDensity() == null && userDensityNorm == null) {
                     s += ", DensityNorm";
                 }
+                if(gas.getDensity() == null && densityNormUnit == null) {
+                    s += ", DensityNormUnit";
+                }
             }
             else {
                 // Always added when no gas is set, so the text is never empty in custom mode, even
@@ -390,8 +398,14 @@ namespace com.siemens.sui.pi.sc.flow.mass {
                 if(userDensityOperating == null) {
                     s += ", DensityOperating";
                 }
+                if(densityOperatingUnit == null) {
+                    s += ", DensityOperatingUnit";
+                }
                 if(userViscosityOperating == null) {
                     s += ", ViscosityOperating";
+                }
+                if(viscosityOperatingUnit == null) {
+                    s += ", ViscosityOperatingUnit";
                 }
                 if(userIsoExp == null) {
                     s += ", IsoExp";
