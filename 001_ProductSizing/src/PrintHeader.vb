@@ -21,13 +21,14 @@ Public Class PrintHeader
         ' With no logo bytes, the rule is drawn at the starting cursor.
         Dim logo = com.siemens.sui.pi.sc.flow.data.Branding.getInstance().getLogo()
         If Not logo Is Nothing Then
-            Dim logoImage As Image = New Bitmap(New IO.MemoryStream(logo))
-            'Logo zeichnen
-            Dim logoWidth As Single = CType(logoImage.Width() * 1.0 / logoImage.Height() * logoHeight, Single)
-            ' Fixed 40 height with the width scaled to keep the aspect ratio. Example: a 200x100
-            ' image is drawn 80x40.
-            g.DrawImage(logoImage, cursor.X, cursor.Y, logoWidth, logoHeight)
-            cursor.Y += logoHeight
+            Using logoStream As New IO.MemoryStream(logo), logoImage As Image = New Bitmap(logoStream)
+                'Logo zeichnen
+                Dim logoWidth As Single = CType(logoImage.Width() * 1.0 / logoImage.Height() * logoHeight, Single)
+                ' Fixed 40 height with the width scaled to keep the aspect ratio. Example: a 200x100
+                ' image is drawn 80x40.
+                g.DrawImage(logoImage, cursor.X, cursor.Y, logoWidth, logoHeight)
+                cursor.Y += logoHeight
+            End Using
         End If
 
         'Abstand zum Header

@@ -27,7 +27,8 @@ Friend Class frmLanguage
 			If LangPositioIdx >= 4 Then Exit For
 		Next LangPositioIdx
 		
-		LastLangToShow = LangPositioIdx
+		' Fewer than five languages end the loop one past the last shown index.
+		LastLangToShow = System.Math.Min(LangPositioIdx, Langs.Length - 1)
 		For LangPositioIdx = 0 To LastLangToShow
 			' Centers the visible labels vertically with a 20-pixel gap. Example: height 279,
 			' LastLangToShow 4, label height 22 gives index 0 a Top of 139.5 - 2 * 42 = 55.5.

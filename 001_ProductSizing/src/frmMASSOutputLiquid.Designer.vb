@@ -891,7 +891,7 @@ Me._lineVandret_5.Visible = False
 Me._lineVandret_4.BackColor = System.Drawing.SystemColors.WindowText
 Me._lineVandret_4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 Me.lineVandret.SetIndex(Me._lineVandret_4, CType(4, Short))
-Me._lineVandret_4.Location = New System.Drawing.Point(8, 248)
+Me._lineVandret_4.Location = New System.Drawing.Point(8, 272)
 Me._lineVandret_4.Name = "_lineVandret_4"
 Me._lineVandret_4.Size = New System.Drawing.Size(768, 1)
 Me._lineVandret_4.TabIndex = 51
@@ -902,7 +902,7 @@ Me._lineVandret_4.Visible = False
 Me._lineVandret_3.BackColor = System.Drawing.SystemColors.WindowText
 Me._lineVandret_3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 Me.lineVandret.SetIndex(Me._lineVandret_3, CType(3, Short))
-Me._lineVandret_3.Location = New System.Drawing.Point(8, 272)
+Me._lineVandret_3.Location = New System.Drawing.Point(8, 248)
 Me._lineVandret_3.Name = "_lineVandret_3"
 Me._lineVandret_3.Size = New System.Drawing.Size(768, 1)
 Me._lineVandret_3.TabIndex = 52
