@@ -23,12 +23,12 @@ namespace com.siemens.sui.pi.sc.flow
 			// fewer than two smaller ones are smaller sensors from the whole list used, with the
 			// same-type ones moved after them.
 			java.util.ArrayList smaller = getSmallerSensors(preferred.getType().getSensors(), preferred);
-			if (((java.util.List) smaller).size() >= 2) {
+			if (smaller.size() >= 2) {
 				return getEndList(smaller);
 			}
 			java.util.ArrayList all_smaller = getSmallerSensors(all, preferred);
-			((java.util.List) all_smaller).removeAll((java.util.Collection) smaller);
-			((java.util.List) all_smaller).addAll((java.util.Collection) smaller);
+			all_smaller.removeAll(smaller);
+			all_smaller.addAll(smaller);
 			return getEndList(all_smaller);
 		}
 		
@@ -36,13 +36,13 @@ namespace com.siemens.sui.pi.sc.flow
 		private static global::java.util.List getLargerPreferredSensors(com.siemens.sui.pi.sc.flow.data.mass.Sensor[] all, com.siemens.sui.pi.sc.flow.data.mass.Sensor preferred)
 		{
 			java.util.ArrayList larger = getLargerSensors(preferred.getType().getSensors(), preferred);
-			if (((java.util.List) larger).size() >= 2) {
+			if (larger.size() >= 2) {
 				return getStartList(larger);
 			}
 			java.util.ArrayList all_larger = getLargerSensors(all, preferred);
 			// Same-type ones already in the list keep their place; only the others are appended.
-			((java.util.List) larger).removeAll((java.util.Collection) all_larger);
-			((java.util.List) all_larger).addAll((java.util.Collection) larger);
+			larger.removeAll(all_larger);
+			all_larger.addAll(larger);
 			return getStartList(all_larger);
 		}
 		
@@ -56,7 +56,7 @@ namespace com.siemens.sui.pi.sc.flow
 				// "Larger" and "smaller" follow Sensor.compareTo. Sensors that compare equal to
 				// the preferred one, including itself, fall in neither list.
 				if (all[i].compareTo(preferred) > 0) {
-					larger.add((object) all[i]);
+					larger.add(all[i]);
 				}
 			}
 			return larger;
@@ -80,7 +80,7 @@ namespace com.siemens.sui.pi.sc.flow
 				
 			{
 				if (all[i].compareTo(preferred) < 0) {
-					smaller.add((object) all[i]);
+					smaller.add(all[i]);
 				}
 			}
 			return smaller;
@@ -101,52 +101,44 @@ namespace com.siemens.sui.pi.sc.flow
 		{
 			// setLocale must run first; this is checked before any input is read.
 			if (inputLocale == null || outputLocale == null) {
-				string message = "Missing locale. Call setLocale first.";
-				throw new global::java.lang.IllegalStateException(message);
+				throw new global::java.lang.IllegalStateException("Missing locale. Call setLocale first.");
 			}
-			global::java.util.TreeMap treemap;
 			// The copy makes key lookups ignore case. Keys that differ only in case collapse to
 			// one entry, and a null key throws.
-			treemap = new java.util.TreeMap(global::java.lang.String.CASE_INSENSITIVE_ORDER);
-			((java.util.Map) treemap).putAll(m);
-			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters;
-			abstractuserparameters = constructParameters();
-			abstractuserparameters.setUserMinFlowrate(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAMIN"));
-			abstractuserparameters.setUserMaxFlowrate(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAMAX"));
-			abstractuserparameters.setFlowrateUnit(((java.util.Map) treemap).get((object) "MGWK_7MF1002_FLRAUNIT"));
-			abstractuserparameters.setUserMaxPressureDrop(((java.util.Map) treemap).get((object) "MGWK_7MF1002_PREDROPMAX"));
-			abstractuserparameters.setMaxPressureDropUnit(((java.util.Map) treemap).get((object) "MGWK_7MF1002_PREDROPUNIT"));
-			abstractuserparameters.setPreferredSizeID(((java.util.Map) treemap).get((object) "MGWK_7MF1002_SENSSIZE"));
+			global::java.util.TreeMap treemap = new java.util.TreeMap(global::java.lang.String.CASE_INSENSITIVE_ORDER);
+			treemap.putAll(m);
+			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters = constructParameters();
+			abstractuserparameters.setUserMinFlowrate(treemap.get("MGWK_7MF1002_FLRAMIN"));
+			abstractuserparameters.setUserMaxFlowrate(treemap.get("MGWK_7MF1002_FLRAMAX"));
+			abstractuserparameters.setFlowrateUnit(treemap.get("MGWK_7MF1002_FLRAUNIT"));
+			abstractuserparameters.setUserMaxPressureDrop(treemap.get("MGWK_7MF1002_PREDROPMAX"));
+			abstractuserparameters.setMaxPressureDropUnit(treemap.get("MGWK_7MF1002_PREDROPUNIT"));
+			abstractuserparameters.setPreferredSizeID(treemap.get("MGWK_7MF1002_SENSSIZE"));
 			// Subclasses read their own keys from the same case-insensitive map after the shared
 			// values are set.
 			parseParameters(treemap);
 			// Completeness is checked before validity, so a missing value is reported as missing
 			// and never as the flowrate range message.
 			if (!abstractuserparameters.isComplete()) {
-				string errormsg = new java.lang.StringBuffer().append("Missing parameters from input").append(abstractuserparameters.getMissingParams()).toString();
-				string message = errormsg;
-				throw new global::java.lang.IllegalArgumentException(message);
+				throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Missing parameters from input").append(abstractuserparameters.getMissingParams()).toString());
 			}
 			if (!abstractuserparameters.isValid()) {
-				string message = lang.@get("input_Error_MaxMinFlowrate");
-				throw new global::java.lang.IllegalArgumentException(message);
+				throw new global::java.lang.IllegalArgumentException(lang.@get("input_Error_MaxMinFlowrate"));
 			}
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		protected internal virtual void setParameters(string str1, string str2, com.siemens.sui.pi.sc.flow.data.Unit u1, string str3, com.siemens.sui.pi.sc.flow.data.Unit u2, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
+		protected internal virtual void setParameters(string minFlowrate, string maxFlowrate, com.siemens.sui.pi.sc.flow.data.Unit flowrateUnit, string maxPressureDrop, com.siemens.sui.pi.sc.flow.data.Unit maxPressureDropUnit, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
 		{
 			if (inputLocale == null || outputLocale == null) {
-				string message = "Missing locale. Call setLocale first.";
-				throw new global::java.lang.IllegalStateException(message);
+				throw new global::java.lang.IllegalStateException("Missing locale. Call setLocale first.");
 			}
-			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters;
-			abstractuserparameters = constructParameters();
-			abstractuserparameters.setUserMinFlowrate((object) str1);
-			abstractuserparameters.setUserMaxFlowrate((object) str2);
-			abstractuserparameters.setFlowrateUnit(u1);
-			abstractuserparameters.setUserMaxPressureDrop((object) str3);
-			abstractuserparameters.setMaxPressureDropUnit(u2);
+			com.siemens.sui.pi.sc.flow.mass.AbstractUserParameters abstractuserparameters = constructParameters();
+			abstractuserparameters.setUserMinFlowrate(minFlowrate);
+			abstractuserparameters.setUserMaxFlowrate(maxFlowrate);
+			abstractuserparameters.setFlowrateUnit(flowrateUnit);
+			abstractuserparameters.setUserMaxPressureDrop(maxPressureDrop);
+			abstractuserparameters.setMaxPressureDropUnit(maxPressureDropUnit);
 			abstractuserparameters.setPreferredSensor(s);
 		}
 		
@@ -166,9 +158,9 @@ namespace com.siemens.sui.pi.sc.flow
 			// one, then up to two larger. For a type whose sensors are stored as A<B<C<D<E with C
 			// preferred, the result is A, B, C, D, E.
 			java.util.ArrayList preferredsensors = new java.util.ArrayList(5);
-			preferredsensors.addAll((java.util.Collection) getSmallerPreferredSensors(sarr, s));
-			preferredsensors.add((object) s);
-			preferredsensors.addAll((java.util.Collection) getLargerPreferredSensors(sarr, s));
+			preferredsensors.addAll(getSmallerPreferredSensors(sarr, s));
+			preferredsensors.add(s);
+			preferredsensors.addAll(getLargerPreferredSensors(sarr, s));
 			return (com.siemens.sui.pi.sc.flow.data.mass.Sensor[]) preferredsensors.toArray(new com.siemens.sui.pi.sc.flow.data.mass.Sensor[0]);
 		}
 	}

@@ -44,16 +44,15 @@ namespace com.siemens.sui.pi.sc.flow
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual void setLocale(java.util.Locale l1, java.util.Locale l2, bool b)
+        public virtual void setLocale(java.util.Locale l1, java.util.Locale l2, bool useLocale)
         {
-            // When b is false, the given locales are still stored and still choose the language
-            // pack, but numbers are parsed and formatted with the JVM default locale.
-            int num = b ? 1 : 0;
+            // When useLocale is false, the given locales are still stored and still choose the
+            // language pack, but numbers are parsed and formatted with the JVM default locale.
             inputLocale = l1;
             outputLocale = l2;
-            useLocaleForNumbers = (num != 0);
+            useLocaleForNumbers = useLocale;
             com.siemens.sui.pi.sc.flow.data.DataStore dataStore = com.siemens.sui.pi.sc.flow.data.DataStore.getInstance();
-            if (num != 0)
+            if (useLocale)
             {
                 number = new NumberHandler(l1, l2);
             }
@@ -66,8 +65,7 @@ namespace com.siemens.sui.pi.sc.flow
             lang = dataStore.getLanguagePacks().getLanguageByLocale(l2);
             if (lang == null)
             {
-                string message = new java.lang.StringBuffer().append("Missing languagePack for locale: ").append(l2).toString();
-                throw new java.lang.IllegalArgumentException(message);
+                throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Missing languagePack for locale: ").append(l2).toString());
             }
         }
 
@@ -82,8 +80,7 @@ namespace com.siemens.sui.pi.sc.flow
             }
             catch (java.lang.ClassNotFoundException ex)
             {
-                string message = ex.getMessage();
-                throw new java.lang.NoClassDefFoundError(message);
+                throw new java.lang.NoClassDefFoundError(ex.getMessage());
             }
         }
 

@@ -15,17 +15,17 @@ namespace com.siemens.sui.pi.sc.flow
 		protected internal java.text.NumberFormat outFormat;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public NumberHandler(java.util.Locale l1, java.util.Locale l2)
+		public NumberHandler(java.util.Locale inputLocale, java.util.Locale outputLocale)
 		{
-			this.inFormat = java.text.NumberFormat.getNumberInstance(l1);
-			this.outFormat = java.text.NumberFormat.getNumberInstance(l2);
+			this.inFormat = java.text.NumberFormat.getNumberInstance(inputLocale);
+			this.outFormat = java.text.NumberFormat.getNumberInstance(outputLocale);
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string format(double d, int i)
+		public virtual string format(double d, int fractionDigits)
 		{
-			this.outFormat.setMaximumFractionDigits(i);
-			this.outFormat.setMinimumFractionDigits(i);
+			this.outFormat.setMaximumFractionDigits(fractionDigits);
+			this.outFormat.setMinimumFractionDigits(fractionDigits);
 			return this.outFormat.format(d);
 		}
 
@@ -38,74 +38,68 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string formatMeaning(double d, int i)
+		public virtual string formatMeaning(double d, int significantDigits)
 		{
-			int num = i;
+			int digits = significantDigits;
 			// Number of digits before the decimal point, e.g. 123.4 gives floor(2.09)+1 = 3 and
 			// 0.05 gives -1. Zero gives negative infinity from the log.
-			int num1 = (int)Math.Floor(NumberHandler.log10(Math.Abs(d))) + 1;
+			int integerDigits = (int)Math.Floor(NumberHandler.log10(Math.Abs(d))) + 1;
 			// The integer digits are never cut, so with 3 significant digits 12345.6 prints as
 			// 12346.
-			if (num < num1)
+			if (digits < integerDigits)
 			{
-				num = num1;
+				digits = integerDigits;
 			}
 			// Fraction digits are what remains of the significant-digit budget, e.g. 3 digits for
 			// 1.2345 gives 2 places, "1.23".
-			this.outFormat.setMaximumFractionDigits(num - num1);
-			this.outFormat.setMinimumFractionDigits(num - num1);
-			string str = this.outFormat.format(d);
+			this.outFormat.setMaximumFractionDigits(digits - integerDigits);
+			this.outFormat.setMinimumFractionDigits(digits - integerDigits);
+			string text = this.outFormat.format(d);
 			try
 			{
 				// Rounding can add a digit, e.g. 9.996 to 3 digits shows "10.00"; the value is
 				// parsed back and reformatted with one fewer place to give "10.0".
-				int num2 = (int)Math.Floor(NumberHandler.log10(Math.Abs(this.outFormat.parse(str).doubleValue()))) + 1;
-				if (num2 > num1)
+				int roundedIntegerDigits = (int)Math.Floor(NumberHandler.log10(Math.Abs(this.outFormat.parse(text).doubleValue()))) + 1;
+				if (roundedIntegerDigits > integerDigits)
 				{
-					if (num < num1)
+					if (digits < integerDigits)
 					{
-						num = num2;
+						digits = roundedIntegerDigits;
 					}
-					this.outFormat.setMaximumFractionDigits(num - num2);
-					this.outFormat.setMinimumFractionDigits(num - num2);
-					str = this.outFormat.format(d);
+					this.outFormat.setMaximumFractionDigits(digits - roundedIntegerDigits);
+					this.outFormat.setMinimumFractionDigits(digits - roundedIntegerDigits);
+					text = this.outFormat.format(d);
 				}
 			}
 			catch (java.text.ParseException)
 			{
 			}
-			return str;
+			return text;
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual double parseMandatoryDouble(object obj, string str, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
+		public virtual double parseMandatoryDouble(object obj, string fieldName, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
 		{
-			return this.parseMandatoryDouble(obj, false, str, lp);
+			return this.parseMandatoryDouble(obj, false, fieldName, lp);
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual int parseMandatoryInteger(object obj, string str, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
+		public virtual int parseMandatoryInteger(object obj, string fieldName, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
 		{
-			string text;
 			// Empty input reports the empty-field message; anything else that fails to parse
 			// reports the alpha-field message.
 			if (obj == null || obj.ToString().Length == 0)
 			{
-				text = Util.replace(lp.get("input_Error_EmptyField"), "<FieldName>", Util.replace(str, ":", ""));
-				string str1 = text;
-				throw new java.lang.IllegalArgumentException(str1);
+				throw new java.lang.IllegalArgumentException(Util.replace(lp.get("input_Error_EmptyField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 			}
-			text = Util.replace(lp.get("input_Error_AlphaField"), "<FieldName>", Util.replace(str, ":", ""));
-			int num = this.parseMandatoryInteger(obj, text);
+			int value = this.parseMandatoryInteger(obj, Util.replace(lp.get("input_Error_AlphaField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 			// Zero and negative values are rejected with the null-field message, so callers always
 			// get an id of at least 1.
-			if (num <= 0)
+			if (value <= 0)
 			{
-				text = Util.replace(lp.get("input_Error_NullField"), "<FieldName>", Util.replace(str, ":", ""));
-				string str2 = text;
-				throw new java.lang.IllegalArgumentException(str2);
+				throw new java.lang.IllegalArgumentException(Util.replace(lp.get("input_Error_NullField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 			}
-			return num;
+			return value;
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -122,41 +116,33 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual double parseMandatoryDouble(object obj, bool b, string str, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
+		public virtual double parseMandatoryDouble(object obj, bool allowNonPositive, string fieldName, com.siemens.sui.pi.sc.flow.data.LanguagePack lp)
 		{
-			bool flag = b;
-			string text;
 			if (obj == null || obj.ToString().Length == 0)
 			{
-				text = Util.replace(lp.get("input_Error_EmptyField"), "<FieldName>", Util.replace(str, ":", ""));
-				string str1 = text;
-				throw new java.lang.IllegalArgumentException(str1);
+				throw new java.lang.IllegalArgumentException(Util.replace(lp.get("input_Error_EmptyField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 			}
-			double num;
+			double value;
 			try
 			{
-				num = this.parseDouble(obj);
+				value = this.parseDouble(obj);
 			}
 			catch (System.Exception)
 			{
-				text = Util.replace(lp.get("input_Error_AlphaField"), "<FieldName>", Util.replace(str, ":", ""));
-				string str2 = text;
-				throw new java.lang.IllegalArgumentException(str2);
+				throw new java.lang.IllegalArgumentException(Util.replace(lp.get("input_Error_AlphaField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 			}
-			if (!flag)
+			if (!allowNonPositive)
 			{
-				if (num <= 0)
+				if (value <= 0)
 				{
-					text = Util.replace(lp.get("input_Error_NullField"), "<FieldName>", Util.replace(str, ":", ""));
-					string str3 = text;
-					throw new java.lang.IllegalArgumentException(str3);
+					throw new java.lang.IllegalArgumentException(Util.replace(lp.get("input_Error_NullField"), "<FieldName>", Util.replace(fieldName, ":", "")));
 				}
 			}
-			return num;
+			return value;
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual int parseMandatoryInteger(object obj, string str)
+		public virtual int parseMandatoryInteger(object obj, string errorMessage)
 		{
 			try
 			{
@@ -164,55 +150,53 @@ namespace com.siemens.sui.pi.sc.flow
 			}
 			catch (System.Exception)
 			{
-				string str1 = str;
-				throw new java.lang.IllegalArgumentException(str1);
+				throw new java.lang.IllegalArgumentException(errorMessage);
 			}
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string formatMeaning(double d, int i1, int i2)
+		public virtual string formatMeaning(double d, int significantDigits, int maxFractionDigits)
 		{
-			int num = i1;
-			double num1 = NumberHandler.log10(Math.Abs(d));
-			int num2 = (int)Math.Floor(num1) + 1;
-			if (num < num2)
+			int digits = significantDigits;
+			int integerDigits = (int)Math.Floor(NumberHandler.log10(Math.Abs(d))) + 1;
+			if (digits < integerDigits)
 			{
-				num = num2;
+				digits = integerDigits;
 			}
-			int num3 = num - num2;
+			int fractionDigits = digits - integerDigits;
 			// The third argument caps fraction places; zero or less means no cap, e.g. 0.000123
 			// with 3 digits and cap 4 prints 0.0001.
-			if (i2 > 0 && num3 > i2)
+			if (maxFractionDigits > 0 && fractionDigits > maxFractionDigits)
 			{
-				num3 = i2;
+				fractionDigits = maxFractionDigits;
 			}
-			this.outFormat.setMaximumFractionDigits(num3);
-			this.outFormat.setMinimumFractionDigits(num3);
-			string str = this.outFormat.format(d);
+			this.outFormat.setMaximumFractionDigits(fractionDigits);
+			this.outFormat.setMinimumFractionDigits(fractionDigits);
+			string text = this.outFormat.format(d);
 			try
 			{
-				int num4 = (int)Math.Floor(NumberHandler.log10(Math.Abs(this.outFormat.parse(str).doubleValue()))) + 1;
-				if (num4 > num2)
+				int roundedIntegerDigits = (int)Math.Floor(NumberHandler.log10(Math.Abs(this.outFormat.parse(text).doubleValue()))) + 1;
+				if (roundedIntegerDigits > integerDigits)
 				{
-					num2 = num4;
-					if (num < num2)
+					integerDigits = roundedIntegerDigits;
+					if (digits < integerDigits)
 					{
-						num = num2;
+						digits = integerDigits;
 					}
-					num3 = num - num2;
-					if (i2 > 0 && num3 > i2)
+					fractionDigits = digits - integerDigits;
+					if (maxFractionDigits > 0 && fractionDigits > maxFractionDigits)
 					{
-						num3 = i2;
+						fractionDigits = maxFractionDigits;
 					}
-					this.outFormat.setMaximumFractionDigits(num3);
-					this.outFormat.setMinimumFractionDigits(num3);
-					str = this.outFormat.format(d);
+					this.outFormat.setMaximumFractionDigits(fractionDigits);
+					this.outFormat.setMinimumFractionDigits(fractionDigits);
+					text = this.outFormat.format(d);
 				}
 			}
 			catch (java.text.ParseException)
 			{
 			}
-			return str;
+			return text;
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -235,11 +219,11 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual double parseDouble(string str)
+		public virtual double parseDouble(string text)
 		{
 			// NumberFormat parse stops at the first character it cannot read, so "12abc" yields 12
 			// and only text starting with no number fails.
-			return this.inFormat.parse(str).doubleValue();
+			return this.inFormat.parse(text).doubleValue();
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -249,10 +233,10 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual int parseInteger(string str)
+		public virtual int parseInteger(string text)
 		{
 			// Fractions are truncated, so "2.9" becomes 2.
-			return this.inFormat.parse(str).intValue();
+			return this.inFormat.parse(text).intValue();
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -262,11 +246,11 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string formatMax(double d, int i)
+		public virtual string formatMax(double d, int maxFractionDigits)
 		{
 			// Only the maximum is set, so the minimum left by an earlier call still pads with
 			// trailing zeros.
-			this.outFormat.setMaximumFractionDigits(i);
+			this.outFormat.setMaximumFractionDigits(maxFractionDigits);
 			return this.outFormat.format(d);
 		}
 	}

@@ -20,7 +20,6 @@ namespace com.siemens.sui.pi.sc.flow
 		/// </summary>
 		public virtual java.util.Map getOverview(bool showEOLSizes)
 		{
-			int showEOL = showEOLSizes ? 1 : 0;
 			if (@params == null)
 			{
 				throw new java.lang.IllegalStateException("Missing user parameters. Call setParameters first.");
@@ -76,7 +75,7 @@ namespace com.siemens.sui.pi.sc.flow
 				{
 					if (systems[i] != null)
 					{
-						com.siemens.sui.pi.sc.flow.mag.result.OverviewItem item = com.siemens.sui.pi.sc.flow.mag.Sizing.calculateOverviewItem(@params, systems[i], showEOL != 0);
+						com.siemens.sui.pi.sc.flow.mag.result.OverviewItem item = com.siemens.sui.pi.sc.flow.mag.Sizing.calculateOverviewItem(@params, systems[i], showEOLSizes);
 						if (item != null)
 						{
 							overviewItems.add(item);
@@ -118,7 +117,7 @@ namespace com.siemens.sui.pi.sc.flow
 			return false;
 		}
 
-		public virtual void setParameters(string str1, string str2, com.siemens.sui.pi.sc.flow.data.Unit u1, string str3, string str4, com.siemens.sui.pi.sc.flow.data.Unit u2, com.siemens.sui.pi.sc.flow.data.mag.SensorType st, com.siemens.sui.pi.sc.flow.data.mag.SensorSize ss)
+		public virtual void setParameters(string minFlowrate, string maxFlowrate, com.siemens.sui.pi.sc.flow.data.Unit flowrateUnit, string minAccuracy, string maxVelocity, com.siemens.sui.pi.sc.flow.data.Unit velocityUnit, com.siemens.sui.pi.sc.flow.data.mag.SensorType sensorType, com.siemens.sui.pi.sc.flow.data.mag.SensorSize preferredSize)
 		{
 			if (inputLocale == null || outputLocale == null)
 			{
@@ -126,14 +125,14 @@ namespace com.siemens.sui.pi.sc.flow
 			}
 
 			@params = new com.siemens.sui.pi.sc.flow.mag.UserParameters(number, lang);
-			@params.setUserMinFlowrate(str1);
-			@params.setUserMaxFlowrate(str2);
-			@params.setFlowrateUnit(u1);
-			@params.setUserMinAccuracy(str3);
-			@params.setUserMaxVelocity(str4);
-			@params.setVelocityUnit(u2);
-			@params.setSensorType(st);
-			@params.setPreferredSize(ss);
+			@params.setUserMinFlowrate(minFlowrate);
+			@params.setUserMaxFlowrate(maxFlowrate);
+			@params.setFlowrateUnit(flowrateUnit);
+			@params.setUserMinAccuracy(minAccuracy);
+			@params.setUserMaxVelocity(maxVelocity);
+			@params.setVelocityUnit(velocityUnit);
+			@params.setSensorType(sensorType);
+			@params.setPreferredSize(preferredSize);
 		}
 
 		public override void setParameters(java.util.Map m)
@@ -213,12 +212,12 @@ namespace com.siemens.sui.pi.sc.flow
 			// reads them back from the map.
 			if (this.isVelocityOutOfBound(retValue))
 			{
-				string tmp = @params.getLanguage().get("pres_High_Velocity");
-				tmp = com.siemens.sui.pi.sc.flow.Util.replace(tmp, "<MaxVelocity>", number.format(sys.getSensor().getType().getMaxVelocity(), 2));
+				string highVelocityMsg = @params.getLanguage().get("pres_High_Velocity");
+				highVelocityMsg = com.siemens.sui.pi.sc.flow.Util.replace(highVelocityMsg, "<MaxVelocity>", number.format(sys.getSensor().getType().getMaxVelocity(), 2));
 				// The second placeholder gets 125 % of the type's maximum velocity. For example,
 				// 10 m/s gives 12.50.
-				tmp = com.siemens.sui.pi.sc.flow.Util.replace(tmp, "<aMaxVelocity>", number.format(sys.getSensor().getType().getMaxVelocity() * 1.25, 2));
-				retValue.put("High_Velocity_Msg", tmp);
+				highVelocityMsg = com.siemens.sui.pi.sc.flow.Util.replace(highVelocityMsg, "<aMaxVelocity>", number.format(sys.getSensor().getType().getMaxVelocity() * 1.25, 2));
+				retValue.put("High_Velocity_Msg", highVelocityMsg);
 			}
 			retValue.put("Converter_Choice", sys.getTransmitter().getName());
 			retValue.put("Sensor_Choice", @params.getSensorType().getName());

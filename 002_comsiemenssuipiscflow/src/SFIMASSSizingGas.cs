@@ -65,25 +65,25 @@ namespace com.siemens.sui.pi.sc.flow
 		/// Sets the user-provided parameters for a regular sizing with a gas taken from the data store.
 		/// </summary>
 		/// <exception cref="IllegalArgumentException"> if any invalid values are given </exception>
-		public virtual void setParameters(Gas g, string str1, string str2, Unit u1, string str3, Unit u2, string str4, Unit u3, string str5, Unit u4, Sensor s)
+		public virtual void setParameters(Gas gas, string minFlowrate, string maxFlowrate, Unit flowrateUnit, string pressure, Unit pressureUnit, string temperature, Unit temperatureUnit, string maxPressureDrop, Unit maxPressureDropUnit, Sensor sensor)
 		{
 			// The shared values go in first, so the gas set on the next line is applied to the
 			// parameter object they were stored in.
-			setParameters(str1, str2, u1, str3, u2, str4, u3, str5, u4, s);
-			@params.setGas(g);
+			setParameters(minFlowrate, maxFlowrate, flowrateUnit, pressure, pressureUnit, temperature, temperatureUnit, maxPressureDrop, maxPressureDropUnit, sensor);
+			@params.setGas(gas);
 		}
 
 		/// <summary>
 		/// Sets the user-provided parameters for a regular sizing with a gas and a normal density.
 		/// </summary>
 		/// <exception cref="IllegalArgumentException"> if any invalid values are given </exception>
-		public virtual void setParameters(Gas g, string str1, string str2, Unit u1, string str3, Unit u2, string str4, Unit u3, string str5, Unit u4, string str6, Unit u5, Sensor s)
+		public virtual void setParameters(Gas gas, string minFlowrate, string maxFlowrate, Unit flowrateUnit, string pressure, Unit pressureUnit, string temperature, Unit temperatureUnit, string densityNorm, Unit densityNormUnit, string maxPressureDrop, Unit maxPressureDropUnit, Sensor sensor)
 		{
 			// The fourth value/unit pair is passed on as the maximum pressure drop, while the
-			// third pair (str5, u4) is kept back and stored as the normal density afterwards.
-			setParameters(g, str1, str2, u1, str3, u2, str4, u3, str6, u5, s);
-			@params.setUserDensityNorm(str5);
-			@params.setDensityNormUnit(u4);
+			// third pair (densityNorm, densityNormUnit) is kept back and stored afterwards.
+			setParameters(gas, minFlowrate, maxFlowrate, flowrateUnit, pressure, pressureUnit, temperature, temperatureUnit, maxPressureDrop, maxPressureDropUnit, sensor);
+			@params.setUserDensityNorm(densityNorm);
+			@params.setDensityNormUnit(densityNormUnit);
 		}
 
 		/// <summary>
@@ -91,19 +91,18 @@ namespace com.siemens.sui.pi.sc.flow
 		/// given by its name, operating density, dynamic viscosity and number of atoms.
 		/// </summary>
 		/// <exception cref="IllegalArgumentException"> if any invalid values are given </exception>
-		public virtual void setParameters(string str1, string str2, string str3, Unit u1, string str4, Unit u2, string str5, Unit u3, string str6, Unit u4, string str7, Unit u5, int i, string str8, Unit u6, Sensor s)
+		public virtual void setParameters(string gasName, string minFlowrate, string maxFlowrate, Unit flowrateUnit, string pressure, Unit pressureUnit, string temperature, Unit temperatureUnit, string densityOperating, Unit densityOperatingUnit, string viscosityOperating, Unit viscosityOperatingUnit, int atomCount, string maxPressureDrop, Unit maxPressureDropUnit, Sensor sensor)
 		{
-			// The first string is the gas name and is not passed on; the flow range starts at the
-			// second string, and the eighth string with its unit is the maximum pressure drop.
-			setParameters(str2, str3, u1, str4, u2, str5, u3, str8, u6, s);
-			@params.setGasName(str1);
-			@params.setUserDensityOperating(str6);
-			@params.setDensityOperatingUnit(u4);
-			@params.setUserViscosityOperating(str7);
-			@params.setViscosityOperatingUnit(u5);
+			// The gas name is not passed on; it is stored with the values that describe the gas.
+			setParameters(minFlowrate, maxFlowrate, flowrateUnit, pressure, pressureUnit, temperature, temperatureUnit, maxPressureDrop, maxPressureDropUnit, sensor);
+			@params.setGasName(gasName);
+			@params.setUserDensityOperating(densityOperating);
+			@params.setDensityOperatingUnit(densityOperatingUnit);
+			@params.setUserViscosityOperating(viscosityOperating);
+			@params.setViscosityOperatingUnit(viscosityOperatingUnit);
 			// The atom count is handed over as given; the parameter object derives the isentropic
 			// exponent from it.
-			@params.setUserIsoExpFromAtomCount(i);
+			@params.setUserIsoExpFromAtomCount(atomCount);
 		}
 
 		public virtual GasUserParameters getParameters()
@@ -205,7 +204,7 @@ namespace com.siemens.sui.pi.sc.flow
 		{
 			// The sensor ID is parsed before the parameter check, so a missing or non-numeric
 			// SensorID fails even when parameters are set.
-			int SID = Integer.parseInt((string) m.get("SensorID"));
+			int sensorID = Integer.parseInt((string) m.get("SensorID"));
 			if (@params == null)
 			{
 				throw new IllegalStateException("Missing user parameters. Call setParameters first.");
@@ -213,7 +212,7 @@ namespace com.siemens.sui.pi.sc.flow
 			DataStore store = DataStore.getInstance();
 			// The sensor is used below without a null check, so an ID unknown to the data store
 			// fails when its type and name are read.
-			Sensor sensor = store.getMassData().getSensorByID(SID);
+			Sensor sensor = store.getMassData().getSensorByID(sensorID);
 			// The same sensor is sized over three flow scales; only the linear scale feeds the
 			// flow velocity warning.
 			List logPressure = Sizing.calculateGasDetailItems(@params, sensor, "log");

@@ -34,16 +34,16 @@ namespace com.siemens.sui.pi.sc.flow
 			@params.setDensityUnit(m.get("MGWK_7MF1002_DENSUNIT"));
 		}
 
-		public virtual void setParameters(string str1, string str2, string str3, com.siemens.sui.pi.sc.flow.data.Unit u1, string str4, com.siemens.sui.pi.sc.flow.data.Unit u2, string str5, com.siemens.sui.pi.sc.flow.data.Unit u3, string str6, com.siemens.sui.pi.sc.flow.data.Unit u4, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
+		public virtual void setParameters(string liquidName, string minFlowrate, string maxFlowrate, com.siemens.sui.pi.sc.flow.data.Unit flowrateUnit, string viscosity, com.siemens.sui.pi.sc.flow.data.Unit viscosityUnit, string density, com.siemens.sui.pi.sc.flow.data.Unit densityUnit, string maxPressureDrop, com.siemens.sui.pi.sc.flow.data.Unit maxPressureDropUnit, com.siemens.sui.pi.sc.flow.data.mass.Sensor s)
 		{
 			// The shared fields go through the inherited overload first, and the liquid fields are
 			// set afterwards on @params.
-			this.setParameters(str2, str3, u1, str6, u4, s);
-			@params.setLiquidName(str1);
-			@params.setUserViscosity(str4);
-			@params.setViscosityUnit(u2);
-			@params.setUserDensity(str5);
-			@params.setDensityUnit(u3);
+			this.setParameters(minFlowrate, maxFlowrate, flowrateUnit, maxPressureDrop, maxPressureDropUnit, s);
+			@params.setLiquidName(liquidName);
+			@params.setUserViscosity(viscosity);
+			@params.setViscosityUnit(viscosityUnit);
+			@params.setUserDensity(density);
+			@params.setDensityUnit(densityUnit);
 		}
 
 		public virtual com.siemens.sui.pi.sc.flow.mass.LiquidUserParameters getParameters()

@@ -19,13 +19,12 @@ namespace com.siemens.sui.pi.sc.flow
 		/// also passed to any sizer already present.
 		/// </summary>
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public override void  setLocale(java.util.Locale l1, java.util.Locale l2, bool b)
+		public override void  setLocale(java.util.Locale l1, java.util.Locale l2, bool useLocale)
 		{
-			int useLocale = b?1:0;
-			base.setLocale(l1, l2, useLocale != 0);
+			base.setLocale(l1, l2, useLocale);
 			if (sizer != null)
 			{
-                sizer.setLocale(l1, l2, useLocale != 0);
+                sizer.setLocale(l1, l2, useLocale);
 			}
 		}
 		
@@ -35,28 +34,24 @@ namespace com.siemens.sui.pi.sc.flow
 			// The application type key is mandatory. Without it, no concrete sizer can be chosen.
 			if (!m.containsKey("MGWK_7MF1002_APPTYPE"))
 			{
-                string tempString = "Missing MGWK_7MF1002_APPTYPE key.";
-
-                throw new java.lang.IllegalArgumentException(tempString);
+                throw new java.lang.IllegalArgumentException("Missing MGWK_7MF1002_APPTYPE key.");
 			}
 			
-			string str = m.@get("MGWK_7MF1002_APPTYPE").ToString();
+			string appType = m.@get("MGWK_7MF1002_APPTYPE").ToString();
 			
 			// "LI" selects liquid sizing and "GA" selects gas sizing, ignoring case. Any other
 			// value is rejected.
-			if (str.Equals("LI", System.StringComparison.OrdinalIgnoreCase))
+			if (appType.Equals("LI", System.StringComparison.OrdinalIgnoreCase))
 			{
 				sizer = new SFIMASSSizingLiquid();
 			}
-            else if (str.Equals("GA", System.StringComparison.OrdinalIgnoreCase))
+            else if (appType.Equals("GA", System.StringComparison.OrdinalIgnoreCase))
 			{
 				sizer = new SFIMASSSizingGas();
 			}
 			else
 			{
-                string tempString = new java.lang.StringBuffer().append("Invalid value for MGWK_7MF1002_APPTYPE key: ").append(str).toString();
-
-                throw new java.lang.IllegalArgumentException(tempString);
+                throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Invalid value for MGWK_7MF1002_APPTYPE key: ").append(appType).toString());
 			}
 			
 			// The locale is passed on before the parameters so the new sizer reads them with these

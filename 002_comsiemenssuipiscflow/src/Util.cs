@@ -11,28 +11,28 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static string replace(string str1, string str2, string str3)
+		public static string replace(string text, string search, string replacement)
 		{
-			int num = 0;
+			int start = 0;
 			global::java.lang.StringBuffer stringBuffer = new global::java.lang.StringBuffer();
-			int num2;
+			int index;
 			// Search resumes after each match, so matches never overlap: replace("aaa", "aa", "b")
 			// gives "ba".
-			while ((num2 = global::java.lang.String.instancehelper_indexOf(str1, str2, num)) >= 0)
+			while ((index = global::java.lang.String.instancehelper_indexOf(text, search, start)) >= 0)
 			{
-				stringBuffer.append(global::java.lang.String.instancehelper_substring(str1, num, num2)).append(str3);
-				num = num2 + global::java.lang.String.instancehelper_length(str2);
+				stringBuffer.append(global::java.lang.String.instancehelper_substring(text, start, index)).append(replacement);
+				start = index + global::java.lang.String.instancehelper_length(search);
 			}
-			stringBuffer.append(global::java.lang.String.instancehelper_substring(str1, num));
+			stringBuffer.append(global::java.lang.String.instancehelper_substring(text, start));
 			return stringBuffer.toString();
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static double round(double d, int i)
+		public static double round(double d, int places)
 		{
-			// Scales by 10^i, rounds half up to a whole number, then scales back: round(1.2345, 2)
-			// gives 123 / 100 = 1.23.
-			return global::java.lang.Math.round(d * global::java.lang.Math.pow(10.0, (double)i)) / global::java.lang.Math.pow(10.0, (double)i);
+			// Scales by 10^places, rounds half up to a whole number, then scales back:
+			// round(1.2345, 2) gives 123 / 100 = 1.23.
+			return global::java.lang.Math.round(d * global::java.lang.Math.pow(10.0, places)) / global::java.lang.Math.pow(10.0, places);
 		}
 	}
 }

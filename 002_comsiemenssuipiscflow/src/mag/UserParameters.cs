@@ -114,25 +114,20 @@ namespace com.siemens.sui.pi.sc.flow.mag
 		[MethodImpl(MethodImplOptions.NoInlining)]
 		public virtual void setFlowrateUnit(com.siemens.sui.pi.sc.flow.data.Unit u)
 		{
-			string text;
 			if (u == null)
 			{
 				// The label text has its colon removed so it reads as a field name inside the
 				// error message.
-				text = Util.replace(this.language.get("input_Error_NullField"), "<FieldName>", Util.replace(this.language.get("input_FlowUnit"), ":", ""));
-				string str = text;
-				throw new java.lang.IllegalArgumentException(str);
+				throw new java.lang.IllegalArgumentException(Util.replace(this.language.get("input_Error_NullField"), "<FieldName>", Util.replace(this.language.get("input_FlowUnit"), ":", "")));
 			}
 			if (u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.VOLUME_FLOWRATE)
 			{
-				string str1 = (new java.lang.StringBuffer()).append("Flowrate unit should be volume flowrate and not: ").append(u.getType().toString()).toString();
-				throw new java.lang.IllegalArgumentException(str1);
+				throw new java.lang.IllegalArgumentException((new java.lang.StringBuffer()).append("Flowrate unit should be volume flowrate and not: ").append(u.getType().toString()).toString());
 			}
 			// Stores a copy with id 0 and the first character of the name dropped, so the stored
 			// unit's id and name differ from the one passed in; callers matching on id must use
 			// the original.
-			com.siemens.sui.pi.sc.flow.data.Unit unit = new com.siemens.sui.pi.sc.flow.data.Unit(0, java.lang.String.instancehelper_substring(u.getName(), 1), u.getType(), u.getFactor(), u.getConstant());
-			this.flowrateUnit = unit;
+			this.flowrateUnit = new com.siemens.sui.pi.sc.flow.data.Unit(0, java.lang.String.instancehelper_substring(u.getName(), 1), u.getType(), u.getFactor(), u.getConstant());
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -142,8 +137,7 @@ namespace com.siemens.sui.pi.sc.flow.mag
 			// instead of with the localized message.
 			if (u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.VELOCITY)
 			{
-				string str = (new java.lang.StringBuffer()).append("Velocity unit should be velovity and not: ").append(u.getType().toString()).toString();
-				throw new java.lang.IllegalArgumentException(str);
+				throw new java.lang.IllegalArgumentException((new java.lang.StringBuffer()).append("Velocity unit should be velovity and not: ").append(u.getType().toString()).toString());
 			}
 			this.velocityUnit = u;
 		}
@@ -256,25 +250,24 @@ namespace com.siemens.sui.pi.sc.flow.mag
 		{
 			// Ids must be positive integers; zero or less is rejected with the empty-field message
 			// before the lookup.
-			int num = this.number.parseMandatoryInteger(obj, this.language.get("input_SensorType"), this.language);
+			int id = this.number.parseMandatoryInteger(obj, this.language.get("input_SensorType"), this.language);
 			com.siemens.sui.pi.sc.flow.data.mag.SensorType[] sensorTypes = com.siemens.sui.pi.sc.flow.data.DataStore.getInstance().getMagData().getSensorTypes();
 			com.siemens.sui.pi.sc.flow.data.mag.SensorType sensorType = null;
-			int num1 = 0;
+			int i = 0;
 			// Linear search takes the first type with a matching id, so a duplicate id in the data
 			// shadows later entries.
-			while (num1 < sensorTypes.Length)
+			while (i < sensorTypes.Length)
 			{
-				if (sensorTypes[num1].getId() == num)
+				if (sensorTypes[i].getId() == id)
 				{
-					sensorType = sensorTypes[num1];
+					sensorType = sensorTypes[i];
 					break;
 				}
-				num1 = num1 + 1;
+				i = i + 1;
 			}
 			if (sensorType == null)
 			{
-				string str = (new java.lang.StringBuffer()).append("Unknown sensor type id: ").append(obj).toString();
-				throw new java.lang.IllegalArgumentException(str);
+				throw new java.lang.IllegalArgumentException((new java.lang.StringBuffer()).append("Unknown sensor type id: ").append(obj).toString());
 			}
 			this.setSensorType(sensorType);
 		}

@@ -26,70 +26,64 @@ namespace com.siemens.sui.pi.sc.flow.mass
 			{
 				return null;
 			}
-			double num = accuracyGas(gup, s, gup.getSIMinFlowrate());
-			double num2 = accuracyGas(gup, s, gup.getSIMaxFlowrate());
-			double num3 = pressureDrop(gup, s, gup.getSIMaxFlowrate());
-			double d = velocity(gup, s, gup.getSIMaxFlowrate());
-			double num4 = GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
-			double num5 = machNo(d, num4);
+			double errorMin = accuracyGas(gup, s, gup.getSIMinFlowrate());
+			double errorMax = accuracyGas(gup, s, gup.getSIMaxFlowrate());
+			double pressureDropMax = pressureDrop(gup, s, gup.getSIMaxFlowrate());
+			double velocityMax = velocity(gup, s, gup.getSIMaxFlowrate());
+			double soundSpeed = GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
+			double machNoMax = machNo(velocityMax, soundSpeed);
 			// The 1.5 factor and the 10 % limit only decide whether a row is listed; the stricter
 			// limits for acceptance are checked below.
-			if (num3 < gup.getSIMaxPressureDrop() * 1.5 && num2 <= 10.0)
+			if (pressureDropMax < gup.getSIMaxPressureDrop() * 1.5 && errorMax <= 10.0)
 			{
-				bool flag;
+				bool acceptable;
 				// When a preferred sensor is set, every other sensor is listed but never marked
 				// acceptable.
 				if (gup.getPreferredSensor() != null && !gup.getPreferredSensor().equals(s))
 				{
-					flag = false;
+					acceptable = false;
 				}
 				else
 				{
-					flag = false;
+					acceptable = false;
 					// Acceptance needs the pressure drop within the limit, the error at most 1 %
 					// and the Mach number, rounded to 2 places, at most the type's maximum.
-					if (num3 <= gup.getSIMaxPressureDrop() && num2 <= 1f)
+					if (pressureDropMax <= gup.getSIMaxPressureDrop() && errorMax <= 1.0)
 					{
-						double num6 = Util.round(num5, 2);
-						double maxMachNo = s.getType().getMaxMachNo();
-						if (num6 <= maxMachNo)
+						if (Util.round(machNoMax, 2) <= s.getType().getMaxMachNo())
 						{
-							flag = true;
+							acceptable = true;
 						}
 					}
 				}
-				double num7 = Util.round(num5, 2);
-				double maxMachNo2 = s.getType().getMaxMachNo();
 				// The warning uses the same rounded comparison, so 0.304 against a maximum of 0.3
 				// rounds to 0.30 and gives no warning.
-				bool flowVelocityWarning = num7 > maxMachNo2;
-				return new GasOverviewItem(gup, flag, s, num, num2, num3, num5, flowVelocityWarning, s.getMLFBmask());
+				bool flowVelocityWarning = Util.round(machNoMax, 2) > s.getType().getMaxMachNo();
+				return new GasOverviewItem(gup, acceptable, s, errorMin, errorMax, pressureDropMax, machNoMax, flowVelocityWarning, s.getMLFBmask());
 			}
 			return null;
 		}
 
 		public static double soundSpeed(GasUserParameters gup)
 		{
-			double result = GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
-			return result;
+			return GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
 		}
 
-		public static java.util.List calculateGasDetailItems(GasUserParameters gup, Sensor s, string str)
+		public static java.util.List calculateGasDetailItems(GasUserParameters gup, Sensor s, string spacing)
 		{
 			java.util.List list = new java.util.ArrayList();
-			// The factory lays out the flow rates between min and max in the spacing named by str.
-			QFunction instance = QFunctionFactory.getInstance(str, DETAILS_ELEMENTS_COUNT, gup.getSIMinFlowrate(), gup.getSIMaxFlowrate());
-			double num = GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
+			// The factory lays out the flow rates between min and max in the given spacing.
+			QFunction flowrates = QFunctionFactory.getInstance(spacing, DETAILS_ELEMENTS_COUNT, gup.getSIMinFlowrate(), gup.getSIMaxFlowrate());
+			double soundSpeed = GasCharacteristics.soundSpeed(gup.getSIPressure(), gup.getSIDensityOperating(), gup.getIsoExp());
 			for (int i = 0; i <= DETAILS_ELEMENTS_COUNT; i++)
 			{
-				double num2 = instance.get(i);
-				double b = accuracyGas(gup, s, num2);
-				double num3 = pressureDrop(gup, s, num2);
-				double num4 = velocity(gup, s, num2);
-				double inletVelocity = velocityInlet(gup, s, num2);
-				double num5 = machNo(num4, num);
+				double flowrate = flowrates.get(i);
+				double error = accuracyGas(gup, s, flowrate);
+				double pressureDrop = Sizing.pressureDrop(gup, s, flowrate);
+				double inletVelocity = velocityInlet(gup, s, flowrate);
+				double machNo = Sizing.machNo(velocity(gup, s, flowrate), soundSpeed);
 				// The fixed 1 is the error bound that GasDetailItem uses to flag rows above 1 %.
-				list.add(new GasDetailItem(gup, num2, num3, inletVelocity, b, 1f, num5, s.getType().getMaxMachNo()));
+				list.add(new GasDetailItem(gup, flowrate, pressureDrop, inletVelocity, error, 1.0, machNo, s.getType().getMaxMachNo()));
 			}
 			return list;
 		}
@@ -111,114 +105,111 @@ namespace com.siemens.sui.pi.sc.flow.mass
 		{
 			if (s.getType().getPressureDropFormula() == PressureDropFormula.TRIOMASS)
 			{
-				double num = area(s.getDiameterMeas());
-				double num2 = velocity(aup, s, d);
-				double num3 = reynold(num2, s.getDiameterMeas(), aup.getSIViscosityKinematic());
-				double num4 = Math.PI * Math.Pow(s.getDiameterInlet() / 2.0, 2.0);
-				double num5;
+				double areaMeas = area(s.getDiameterMeas());
+				double tubeVelocity = velocity(aup, s, d);
+				double tubeReynoldNo = reynold(tubeVelocity, s.getDiameterMeas(), aup.getSIViscosityKinematic());
+				double areaInlet = Math.PI * Math.Pow(s.getDiameterInlet() / 2.0, 2.0);
+				double tubeLambda;
 				// Laminar below Re 2300 uses 64/Re; Re of zero would divide by zero.
-				if (num3 < 2300.0)
+				if (tubeReynoldNo < 2300.0)
 				{
-					num5 = 64.0 / num3;
+					tubeLambda = 64.0 / tubeReynoldNo;
 				}
 				else
 				{
-					num5 = 1f / Math.Pow(1.82 * Log10(num3) - 1.64, 2.0);
+					tubeLambda = 1.0 / Math.Pow(1.82 * Log10(tubeReynoldNo) - 1.64, 2.0);
 				}
 				// Above Re 10000 the turbulent friction factor is raised by 17 %.
-				if (num3 > 10000.0)
+				if (tubeReynoldNo > 10000.0)
 				{
-					num5 = 1.17 * num5;
+					tubeLambda = 1.17 * tubeLambda;
 				}
-				double num6;
+				double lowReynoldFactor;
 				// At Re up to 1000 the loss coefficients grow by a power law; above that they stay
 				// at 1.
-				if (num3 <= 1000.0)
+				if (tubeReynoldNo <= 1000.0)
 				{
-					num6 = 811.06 * Math.Pow(num3, -0.9712);
+					lowReynoldFactor = 811.06 * Math.Pow(tubeReynoldNo, -0.9712);
 				}
 				else
 				{
-					num6 = 1f;
+					lowReynoldFactor = 1.0;
 				}
-				double num7;
+				double zetaTubes;
 				if (s.getDiameterInlet() < 0.1)
 				{
-					num7 = 0.27 * num6 + 0.16 * num6;
+					zetaTubes = 0.27 * lowReynoldFactor + 0.16 * lowReynoldFactor;
 				}
 				else
 				{
-					num7 = 0.28800000000000003 * num6 + 0.18 * num6;
+					zetaTubes = 0.28800000000000003 * lowReynoldFactor + 0.18 * lowReynoldFactor;
 				}
-				double num8 = Math.Pow(num / (0.97 * num) - 1f, 2.0);
-				double num9 = Math.Pow(1f / (num4 / (4.0 * num)) - 1f, 2.0);
-				double num10 = num7 + num8 + num9;
-				double num11 = 8.0 * Math.Pow(d, 2.0) / (aup.getSIDensityOperating() * Math.Pow(Math.PI, 2.0) * Math.Pow(2.0 * Math.Sqrt(Math.Pow(s.getDiameterMeas(), 5.0) / (num10 * s.getDiameterMeas() + num5 * s.getPipeLength())), 2.0));
-				return num11;
+				double zetaContraction = Math.Pow(areaMeas / (0.97 * areaMeas) - 1.0, 2.0);
+				double zetaInlet = Math.Pow(1.0 / (areaInlet / (4.0 * areaMeas)) - 1.0, 2.0);
+				double zetaSum = zetaTubes + zetaContraction + zetaInlet;
+				return 8.0 * Math.Pow(d, 2.0) / (aup.getSIDensityOperating() * Math.Pow(Math.PI, 2.0) * Math.Pow(2.0 * Math.Sqrt(Math.Pow(s.getDiameterMeas(), 5.0) / (zetaSum * s.getDiameterMeas() + tubeLambda * s.getPipeLength())), 2.0));
 			}
 			if (s.getType().getPressureDropFormula() == PressureDropFormula.ABB)
 			{
 				// Both measuring tubes are counted here, so the flow area is doubled.
-				double num = 2.0 * area(s.getDiameterMeas());
-				double num2 = area(s.getDiameterInlet());
-				double num2b = velocity(aup, s, d);
-				double num3 = reynold(num2b, s.getDiameterMeas(), aup.getSIViscosityKinematic());
-				double num5;
-				if (num3 < 2300.0)
+				double areaMeas = 2.0 * area(s.getDiameterMeas());
+				double areaInlet = area(s.getDiameterInlet());
+				double tubeVelocity = velocity(aup, s, d);
+				double tubeReynoldNo = reynold(tubeVelocity, s.getDiameterMeas(), aup.getSIViscosityKinematic());
+				double tubeLambda;
+				if (tubeReynoldNo < 2300.0)
 				{
-					num5 = 64.0 / num3;
+					tubeLambda = 64.0 / tubeReynoldNo;
 				}
 				else
 				{
-					num5 = 1f / Math.Pow(1.82 * Log10(num3) - 1.64, 2.0);
+					tubeLambda = 1.0 / Math.Pow(1.82 * Log10(tubeReynoldNo) - 1.64, 2.0);
 				}
-				if (num3 > 10000.0)
+				if (tubeReynoldNo > 10000.0)
 				{
-					num5 = 1.17 * num5;
+					tubeLambda = 1.17 * tubeLambda;
 				}
-				double num6;
-				if (num3 <= 1000.0)
+				double lowReynoldFactor;
+				if (tubeReynoldNo <= 1000.0)
 				{
-					num6 = 811.06 * Math.Pow(num3, -0.9712);
+					lowReynoldFactor = 811.06 * Math.Pow(tubeReynoldNo, -0.9712);
 				}
 				else
 				{
-					num6 = 1f;
+					lowReynoldFactor = 1.0;
 				}
-				double num7;
+				double zetaTubes;
 				if (s.getDiameterMeas() < 0.01)
 				{
-					num7 = 0.35 * num6 * s.getDiameterMeas();
+					zetaTubes = 0.35 * lowReynoldFactor * s.getDiameterMeas();
 				}
 				else
 				{
-					num7 = 0.31 * num6 * s.getDiameterMeas();
+					zetaTubes = 0.31 * lowReynoldFactor * s.getDiameterMeas();
 				}
-				double num8 = Math.Pow(0.17647058823529416, 2.0) * s.getDiameterMeas();
-				double num9 = Math.Pow(2.0 * num / num2 - 1f, 2.0) * s.getDiameterMeas();
-				double num10 = num7 + num8 + num9;
-				double num11 = 1f / Math.Pow(2.0 * Math.Sqrt(Math.Pow(s.getDiameterMeas(), 5.0) / (num10 + num5 * s.getPipeLength())), 2.0);
-				double result = 8.0 * Math.Pow(d, 2.0) / (aup.getSIDensityOperating() * Math.Pow(Math.PI, 2.0)) * num11;
-				return result;
+				double zetaContraction = Math.Pow(0.17647058823529416, 2.0) * s.getDiameterMeas();
+				double zetaInlet = Math.Pow(2.0 * areaMeas / areaInlet - 1.0, 2.0) * s.getDiameterMeas();
+				double zetaSum = zetaTubes + zetaContraction + zetaInlet;
+				double pipeFactor = 1.0 / Math.Pow(2.0 * Math.Sqrt(Math.Pow(s.getDiameterMeas(), 5.0) / (zetaSum + tubeLambda * s.getPipeLength())), 2.0);
+				return 8.0 * Math.Pow(d, 2.0) / (aup.getSIDensityOperating() * Math.Pow(Math.PI, 2.0)) * pipeFactor;
 			}
-			double num12 = velocity(aup, s, d);
-			double num13 = reynold(num12, s.getDiameterMeas(), aup.getSIViscosityKinematic());
+			double flowVelocity = velocity(aup, s, d);
+			double reynoldNo = reynold(flowVelocity, s.getDiameterMeas(), aup.getSIViscosityKinematic());
 			double lambda;
 			double zetaFaktor;
-			if (num13 < 2300.0)
+			if (reynoldNo < 2300.0)
 			{
-				lambda = 64.0 / num13;
+				lambda = 64.0 / reynoldNo;
 				zetaFaktor = s.getTabsfaktorLaminar();
 			}
 			else
 			{
 				// Turbulent flow uses the iterated friction factor from pipe roughness instead of
 				// a closed formula.
-				lambda = LambdaIteration.iterate(s.getRuhed(), num13, s.getDiameterMeas());
+				lambda = LambdaIteration.iterate(s.getRuhed(), reynoldNo, s.getDiameterMeas());
 				zetaFaktor = s.getTabsfaktorTurbulent();
 			}
-			double result2 = 0.5 * aup.getSIDensityOperating() * Math.Pow(num12, 2.0) * (lambda * (s.getPipeLength() / s.getDiameterMeas()) + zetaFaktor);
-			return result2;
+			return 0.5 * aup.getSIDensityOperating() * Math.Pow(flowVelocity, 2.0) * (lambda * (s.getPipeLength() / s.getDiameterMeas()) + zetaFaktor);
 		}
 
 		/// <summary>
@@ -226,20 +217,20 @@ namespace com.siemens.sui.pi.sc.flow.mass
 		/// </summary>
 		public static double velocityInlet(AbstractUserParameters aup, Sensor s, double d)
 		{
-			double num = Math.PI * Math.Pow(s.getDiameterInlet() / 2.0, 2.0);
-			return d / (aup.getSIDensityOperating() * num);
+			double areaInlet = Math.PI * Math.Pow(s.getDiameterInlet() / 2.0, 2.0);
+			return d / (aup.getSIDensityOperating() * areaInlet);
 		}
 
 		public static double velocity(AbstractUserParameters aup, Sensor s, double d)
 		{
-			double num = Math.PI * Math.Pow(s.getDiameterMeas() / 2.0, 2.0);
+			double areaMeas = Math.PI * Math.Pow(s.getDiameterMeas() / 2.0, 2.0);
 			// These types split the flow over two tubes, so the velocity is halved; for example 1
 			// kg/s at 1000 kg/m3 through two tubes of 0.01 m gives about 6.4 m/s.
 			if (s.getType().getPressureDropFormula() == PressureDropFormula.TRIOMASS || s.getType().getPressureDropFormula() == PressureDropFormula.HEINRICHS || s.getType().getPressureDropFormula() == PressureDropFormula.ABB)
 			{
-				return d / (aup.getSIDensityOperating() * 2.0 * num);
+				return d / (aup.getSIDensityOperating() * 2.0 * areaMeas);
 			}
-			return d / (aup.getSIDensityOperating() * num);
+			return d / (aup.getSIDensityOperating() * areaMeas);
 		}
 
 		/// <summary>
@@ -282,59 +273,59 @@ namespace com.siemens.sui.pi.sc.flow.mass
 			{
 				return null;
 			}
-			double num = accuracyLiquid(lup, s, lup.getSIMinFlowrate());
-			double num2 = accuracyLiquid(lup, s, lup.getSIMaxFlowrate());
-			double num3 = pressureDrop(lup, s, lup.getSIMaxFlowrate());
-			if (num3 < lup.getSIMaxPressureDrop() * 1.5 && num2 <= 10.0)
+			double errorMin = accuracyLiquid(lup, s, lup.getSIMinFlowrate());
+			double errorMax = accuracyLiquid(lup, s, lup.getSIMaxFlowrate());
+			double pressureDropMax = pressureDrop(lup, s, lup.getSIMaxFlowrate());
+			if (pressureDropMax < lup.getSIMaxPressureDrop() * 1.5 && errorMax <= 10.0)
 			{
-				double num4 = velocityInlet(lup, s, lup.getSIMaxFlowrate());
-				bool flag;
+				double inletVelocityMax = velocityInlet(lup, s, lup.getSIMaxFlowrate());
+				bool acceptable;
 				if (lup.getPreferredSensor() != null && !lup.getPreferredSensor().equals(s))
 				{
-					flag = false;
+					acceptable = false;
 				}
 				else
 				{
 					// Liquid acceptance adds a cap of 12 m/s on the inlet velocity at maximum
 					// flow.
-					flag = num3 <= lup.getSIMaxPressureDrop() && num2 <= 1f && num4 <= 12f;
+					acceptable = pressureDropMax <= lup.getSIMaxPressureDrop() && errorMax <= 1.0 && inletVelocityMax <= 12.0;
 				}
-				return new LiquidOverviewItem(lup, flag, s, num, num2, num3, s.getMLFBmask());
+				return new LiquidOverviewItem(lup, acceptable, s, errorMin, errorMax, pressureDropMax, s.getMLFBmask());
 			}
 			return null;
 		}
 
-		public static java.util.List calculateLiquidDetailItems(LiquidUserParameters lup, Sensor s, string str)
+		public static java.util.List calculateLiquidDetailItems(LiquidUserParameters lup, Sensor s, string spacing)
 		{
 			java.util.List list = new java.util.ArrayList();
 			// Ratio for geometric spacing: 11 steps take min to max, so min must be nonzero; for 1
 			// to 2048 the ratio is 2.
-			double num = Math.Pow(lup.getSIMaxFlowrate() / lup.getSIMinFlowrate(), 1.0 / 11.0);
-			double num2 = (lup.getSIMaxFlowrate() - lup.getSIMinFlowrate()) / 11.0;
+			double expRatio = Math.Pow(lup.getSIMaxFlowrate() / lup.getSIMinFlowrate(), 1.0 / DETAILS_ELEMENTS_COUNT);
+			double linearStep = (lup.getSIMaxFlowrate() - lup.getSIMinFlowrate()) / DETAILS_ELEMENTS_COUNT;
 			for (int i = 0; i <= DETAILS_ELEMENTS_COUNT; i++)
 			{
-				double num3;
-				if (string.Equals(str, "exp", StringComparison.OrdinalIgnoreCase))
+				double flowrate;
+				if (string.Equals(spacing, "exp", StringComparison.OrdinalIgnoreCase))
 				{
-					num3 = lup.getSIMinFlowrate() * Math.Pow(num, i);
+					flowrate = lup.getSIMinFlowrate() * Math.Pow(expRatio, i);
 				}
-				else if (string.Equals(str, "log", StringComparison.OrdinalIgnoreCase))
+				else if (string.Equals(spacing, "log", StringComparison.OrdinalIgnoreCase))
 				{
 					// Log spacing puts row 0 at min and row 11 at max, since log(12)/log(12) is 1.
-					num3 = (lup.getSIMaxFlowrate() - lup.getSIMinFlowrate()) * (Math.Log(i + 1) / Math.Log(12.0)) + lup.getSIMinFlowrate();
+					flowrate = (lup.getSIMaxFlowrate() - lup.getSIMinFlowrate()) * (Math.Log(i + 1) / Math.Log(12.0)) + lup.getSIMinFlowrate();
 				}
 				else
 				{
-					// Any other value of str gives even linear spacing.
-					num3 = lup.getSIMinFlowrate() + num2 * i;
+					// Any other spacing gives even linear spacing.
+					flowrate = lup.getSIMinFlowrate() + linearStep * i;
 				}
-				double num4 = accuracyLiquid(lup, s, num3);
-				double b = pressureDrop(lup, s, num3);
-				double num5 = velocity(lup, s, num3);
-				double inletVelocity = velocityInlet(lup, s, num3);
-				double reynoldNo = reynold(num5, s.getDiameterMeas(), lup.getSIViscosityKinematic());
+				double error = accuracyLiquid(lup, s, flowrate);
+				double pressureDrop = Sizing.pressureDrop(lup, s, flowrate);
+				double flowVelocity = velocity(lup, s, flowrate);
+				double inletVelocity = velocityInlet(lup, s, flowrate);
+				double reynoldNo = reynold(flowVelocity, s.getDiameterMeas(), lup.getSIViscosityKinematic());
 				// The fixed 12 is the inlet velocity limit used for the acceptance check.
-				list.add(new LiquidDetailItem(lup, num3, b, inletVelocity, 12.0, num4, 1f, reynoldNo));
+				list.add(new LiquidDetailItem(lup, flowrate, pressureDrop, inletVelocity, 12.0, error, 1.0, reynoldNo));
 			}
 			return list;
 		}

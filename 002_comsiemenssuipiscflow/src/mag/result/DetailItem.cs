@@ -16,52 +16,52 @@ namespace com.siemens.sui.pi.sc.flow.mag.result
 		private bool maxErrorOutOfBounds;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public DetailItem(UserParameters up, double d1, double d2, double d3, java.lang.Double d4)
+		public DetailItem(UserParameters up, double flowrate, double velocity, double velocityOptimized, java.lang.Double error)
 		{
 			NumberHandler numberHandler = up.getNumberHandler();
-			int num = 0;
+			int fractionDigits = 0;
 			// Two decimals for a range under 50 or a minimum under 10; otherwise 0 is passed as
 			// the digit count.
 			if (up.getUserMaxFlowrate() - up.getUserMinFlowrate() < 50.0)
 			{
-				num = 2;
+				fractionDigits = 2;
 			}
 			if (up.getUserMinFlowrate() < 10.0)
 			{
-				num = 2;
+				fractionDigits = 2;
 			}
-			setFlowrate(numberHandler.format(up.getFlowrateUnit().convertTo(d1), num));
-			setVelocity(numberHandler.format(up.getVelocityUnit().convertTo(d2), 2));
+			setFlowrate(numberHandler.format(up.getFlowrateUnit().convertTo(flowrate), fractionDigits));
+			setVelocity(numberHandler.format(up.getVelocityUnit().convertTo(velocity), 2));
 			setVelocityOutOfBounds(false);
 			// A missing error value is shown blank and always flagged out of bounds.
-			if (d4 == null)
+			if (error == null)
 			{
 				setMaxError(string.Empty);
 				setMaxErrorOutOfBounds(true);
 			}
 			else
 			{
-				setMaxError(new java.lang.StringBuffer().append("± ").append(numberHandler.format(d4.doubleValue(), 2))
+				setMaxError(new java.lang.StringBuffer().append("± ").append(numberHandler.format(error.doubleValue(), 2))
 					.toString());
 				setMaxErrorOutOfBounds(false);
 				// Without a minimum accuracy, a known error value is never flagged.
 				if (up.getMinAccuracy() != null)
 				{
-					setMaxErrorOutOfBounds(d4.doubleValue() > up.getMinAccuracy().doubleValue());
+					setMaxErrorOutOfBounds(error.doubleValue() > up.getMinAccuracy().doubleValue());
 				}
 			}
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public DetailItem(UserParameters up, double d1, double d2, double d3, double d4, java.lang.Double d5)
-			: this(up, d1, d2, d3, d5)
+		public DetailItem(UserParameters up, double flowrate, double velocity, double velocityOptimized, double maxVelocity, java.lang.Double error)
+			: this(up, flowrate, velocity, velocityOptimized, error)
 		{
-			// Runs after the base constructor and replaces its false; the unconverted d2 is
+			// Runs after the base constructor and replaces its false; the unconverted velocity is
 			// checked against the SI maximum only when one is set.
-			setVelocityOutOfBounds(d3 > d4);
+			setVelocityOutOfBounds(velocityOptimized > maxVelocity);
 			if (up.getSIMaxVelocity() != null)
 			{
-				setVelocityOutOfBounds(d3 > d4 || d2 > up.getSIMaxVelocity().doubleValue());
+				setVelocityOutOfBounds(velocityOptimized > maxVelocity || velocity > up.getSIMaxVelocity().doubleValue());
 			}
 		}
 
@@ -69,13 +69,13 @@ namespace com.siemens.sui.pi.sc.flow.mag.result
 		/// Takes already formatted values as given, with no conversion or bound checks.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public DetailItem(string str1, string str2, bool b1, string str3, bool b2)
+		public DetailItem(string flowrate, string velocity, bool velocityOutOfBounds, string maxError, bool maxErrorOutOfBounds)
 		{
-			flowrate = str1;
-			velocity = str2;
-			velocityOutOfBounds = b1;
-			maxError = str3;
-			maxErrorOutOfBounds = b2;
+			this.flowrate = flowrate;
+			this.velocity = velocity;
+			this.velocityOutOfBounds = velocityOutOfBounds;
+			this.maxError = maxError;
+			this.maxErrorOutOfBounds = maxErrorOutOfBounds;
 		}
 
 		private void setVelocityOutOfBounds(bool velocityOutOfBounds)

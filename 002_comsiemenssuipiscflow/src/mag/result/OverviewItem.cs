@@ -41,21 +41,19 @@ namespace com.siemens.sui.pi.sc.flow.mag.result
 		/// id comes before sensor id here.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public OverviewItem(bool b, string str1, string str2, string str3, string str4, string str5, string str6, int i1, int i2, string str7, string str8)
+		public OverviewItem(bool acceptable, string product_Ver, string meter_Size, string meter_Min_Flowrate, string velocity_Max, string error_Min, string error_Max, int transmitterID, int sensorID, string sensorMLFBmask, string transmitterMLFBmask)
 		{
-			bool flag = b;
-			OverviewItem overviewItem = this;
-			overviewItem.acceptable = flag;
-			overviewItem.product_Ver = str1;
-			overviewItem.meter_Size = str2;
-			overviewItem.meter_Min_Flowrate = str3;
-			overviewItem.velocity_Max = str4;
-			overviewItem.error_Min = str5;
-			overviewItem.error_Max = str6;
-			overviewItem.transmitterID = i1;
-			overviewItem.sensorID = i2;
-			overviewItem.sensorMLFBmask = str7;
-			overviewItem.transmitterMLFBmask = str8;
+			this.acceptable = acceptable;
+			this.product_Ver = product_Ver;
+			this.meter_Size = meter_Size;
+			this.meter_Min_Flowrate = meter_Min_Flowrate;
+			this.velocity_Max = velocity_Max;
+			this.error_Min = error_Min;
+			this.error_Max = error_Max;
+			this.transmitterID = transmitterID;
+			this.sensorID = sensorID;
+			this.sensorMLFBmask = sensorMLFBmask;
+			this.transmitterMLFBmask = transmitterMLFBmask;
 		}
 
 		public virtual void setAcceptable(bool b)
