@@ -43,24 +43,23 @@ namespace com.siemens.sui.pi.sc.flow.data
             return revisionDate;
         }
 
-        // When flag is true, Branding's company name is added and the nested stores filter their
-        // output by Branding.
+        // When useBranding is true, Branding's company name is added and the nested stores filter
+        // their output by Branding.
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual string toString(bool flag)
+        public virtual string toString(bool useBranding)
         {
-            int num = flag ? 1 : 0;
             java.lang.StringBuffer stringBuffer = new java.lang.StringBuffer();
             stringBuffer.append("DataStore. Revision: ").append(revisionDate).append('\n');
-            if (num != 0)
+            if (useBranding)
             {
                 stringBuffer.append("Branding: ").append(Branding.getInstance().getCompanyName()).append('\n');
             }
             stringBuffer.append(units).append('\n');
             // Calls toString on the nested stores directly, so a null language pack, magnetic or
             // mass store throws here, while null units print as "null".
-            stringBuffer.append(languagePacks.toString(num != 0)).append('\n');
-            stringBuffer.append(magData.toString(num != 0)).append('\n');
-            stringBuffer.append(massData.toString(num != 0)).append('\n');
+            stringBuffer.append(languagePacks.toString(useBranding)).append('\n');
+            stringBuffer.append(magData.toString(useBranding)).append('\n');
+            stringBuffer.append(massData.toString(useBranding)).append('\n');
             return stringBuffer.toString();
         }
 
@@ -104,11 +103,11 @@ namespace com.siemens.sui.pi.sc.flow.data
             languagePacks = lp;
         }
 
-        // Writing is delegated to ResourceLoader with str as its target.
+        // Writing is delegated to ResourceLoader with fileName as its target.
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual void saveInFile(string str)
+        public virtual void saveInFile(string fileName)
         {
-            ResourceLoader.saveDatastore(this, str);
+            ResourceLoader.saveDatastore(this, fileName);
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]

@@ -5,8 +5,8 @@ namespace com.siemens.sui.pi.sc.flow.data
 	[IKVM.Attributes.SourceFile("LanguageNameList.java")]
 	public sealed class LanguageNameList : java.lang.Object
 	{
-		internal static string[] names_Renamed_Field;
-		internal static string[] codes_Renamed_Field;
+		internal static string[] languageNames;
+		internal static string[] languageCodes;
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
 		public LanguageNameList()
@@ -17,8 +17,8 @@ namespace com.siemens.sui.pi.sc.flow.data
 		{
 			// Index i of this array matches index i of the codes array, so both lists must keep
 			// the same order and length.
-			names_Renamed_Field = new string[] {"English", "Español", "Nederlands", "Deutsch", "Francais", "Svenska", "Dansk", "Italian"};
-			codes_Renamed_Field = new string[] {"en", "es", "nl", "de", "fr", "sv", "da", "it"};
+			languageNames = new string[] {"English", "Español", "Nederlands", "Deutsch", "Francais", "Svenska", "Dansk", "Italian"};
+			languageCodes = new string[] {"en", "es", "nl", "de", "fr", "sv", "da", "it"};
 		}
 		
 		/// <summary> Returns an array containing the language names of the SC Flow applications' GUI.</summary>
@@ -30,7 +30,7 @@ namespace com.siemens.sui.pi.sc.flow.data
 			{
 				// Returns the shared array itself, so a change made by one caller is seen by every
 				// caller.
-				return names_Renamed_Field;
+				return languageNames;
 			}
 			
 		}
@@ -41,7 +41,7 @@ namespace com.siemens.sui.pi.sc.flow.data
 			
 			get
 			{
-				return codes_Renamed_Field;
+				return languageCodes;
 			}
 			
 		}

@@ -27,20 +27,20 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string @get(string str)
+		public virtual string @get(string key)
 		{
-			if (this.data.containsKey(str))
+			if (this.data.containsKey(key))
 			{
-				return this.applyBranding(str, (string)this.data.@get(str));
+				return this.applyBranding(key, (string)this.data.@get(key));
 			}
 			// Unknown keys give a visible marker instead of null, so callers always get text.
-			return "MISSING: " + str;
+			return "MISSING: " + key;
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		private string applyBranding(string a, string b)
+		private string applyBranding(string key, string text)
 		{
-			return Branding.getInstance().applyBranding(a, b);
+			return Branding.getInstance().applyBranding(key, text);
 		}
 		
 		public virtual void setName(string str)
@@ -54,10 +54,10 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual void insertString(string str1, string str2)
+		public virtual void insertString(string key, string text)
 		{
 			// Inserting an existing key replaces its text.
-			this.data.put(str1, str2);
+			this.data.put(key, text);
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
@@ -74,17 +74,17 @@ namespace com.siemens.sui.pi.sc.flow.data
 			Iterator iterator = this.data.keySet().iterator();
 			while (iterator.hasNext())
 			{
-				string text = (string)iterator.next();
+				string key = (string)iterator.next();
 				// This goes through get, so the listed texts are branded.
-				string text2 = this.@get(text);
+				string text = this.@get(key);
 				// Texts over 20 characters are cut to their first 20, followed by "...".
-				if (global::java.lang.String.instancehelper_length(text2) > 20)
+				if (global::java.lang.String.instancehelper_length(text) > 20)
 				{
-					stringBuilder.append("\n  ").append(text).append(": ").append(global::java.lang.String.instancehelper_substring(text2, 0, 20)).append("...");
+					stringBuilder.append("\n  ").append(key).append(": ").append(global::java.lang.String.instancehelper_substring(text, 0, 20)).append("...");
 				}
 				else
 				{
-					stringBuilder.append("\n  ").append(text).append(": ").append(text2);
+					stringBuilder.append("\n  ").append(key).append(": ").append(text);
 				}
 			}
 			return stringBuilder.toString();

@@ -29,12 +29,12 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual string toString(bool flag)
+		public virtual string toString(bool useBranding)
 		{
 			java.lang.StringBuffer stringBuffer = new java.lang.StringBuffer("Languages:");
 			for (int i = 0; i < packs.Length; i++)
 			{
-				if (!flag || Branding.getInstance().allowLanguagePack(packs[i]))
+				if (!useBranding || Branding.getInstance().allowLanguagePack(packs[i]))
 				{
 					stringBuffer.append('\n').append(packs[i]);
 				}
@@ -58,11 +58,11 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual LanguagePack getLanguageByCode(string str)
+		public virtual LanguagePack getLanguageByCode(string code)
 		{
 			for (int i = 0; i < packs.Length; i++)
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(packs[i].getCode(), str))
+				if (java.lang.String.instancehelper_equalsIgnoreCase(packs[i].getCode(), code))
 				{
 					return packs[i];
 				}
@@ -71,11 +71,11 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual LanguagePack getLanguageByName(string str)
+		public virtual LanguagePack getLanguageByName(string name)
 		{
 			for (int i = 0; i < packs.Length; i++)
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(packs[i].getName(), str))
+				if (java.lang.String.instancehelper_equalsIgnoreCase(packs[i].getName(), name))
 				{
 					return packs[i];
 				}

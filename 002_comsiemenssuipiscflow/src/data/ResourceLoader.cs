@@ -19,17 +19,17 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public static void saveDatastore(DataStore ds, string str)
+		public static void saveDatastore(DataStore ds, string fileName)
 		{
 			java.io.File f;
 			java.io.ObjectOutputStream objoutputstream;
 			try
 			{
-				f = new java.io.File(str);
+				f = new java.io.File(fileName);
 				objoutputstream = new java.io.ObjectOutputStream(new java.io.FileOutputStream(f));
 				try
 				{
-					objoutputstream.writeObject((object) ds);
+					objoutputstream.writeObject(ds);
 				}
 				finally
 				{
@@ -39,9 +39,8 @@ namespace com.siemens.sui.pi.sc.flow.data
 			}
 			catch (java.io.IOException ioexception)
 			{
-				java.lang.Throwable.instancehelper_printStackTrace((global::System.Exception) ioexception);
-				string s = new java.lang.StringBuffer().append("Unable to write data file: ").append(java.lang.Throwable.instancehelper_toString((global::System.Exception) ioexception)).toString();
-				throw new global::java.lang.IllegalStateException(s);
+				java.lang.Throwable.instancehelper_printStackTrace(ioexception);
+				throw new global::java.lang.IllegalStateException(new java.lang.StringBuffer().append("Unable to write data file: ").append(java.lang.Throwable.instancehelper_toString(ioexception)).toString());
 			}
 		}
 		
@@ -79,13 +78,13 @@ namespace com.siemens.sui.pi.sc.flow.data
 		[global::IKVM.Attributes.ThrowsAttribute(new string[] {
 			"java.io.StreamCorruptedException", 
 			"java.io.IOException"})]
-		private java.io.Reader openIntroduction(string a, java.util.Locale b)
+		private java.io.Reader openIntroduction(string family, java.util.Locale locale)
 		{
 			java.lang.ClassLoader classloader = base.getClass().getClassLoader();
 			// Only the language is used, so "magnetic" with a German locale asks for
 			// "magnetic-introduction-de.txt" and any country part is ignored.
-			string s = new java.lang.StringBuffer().append(a).append("-introduction-").append(b.getLanguage()).append(".txt").toString();
-			java.io.InputStream inputstream = classloader.getResourceAsStream(s);
+			string resourceName = new java.lang.StringBuffer().append(family).append("-introduction-").append(locale.getLanguage()).append(".txt").toString();
+			java.io.InputStream inputstream = classloader.getResourceAsStream(resourceName);
 			if (inputstream != null)
 			{
 				java.io.InputStreamReader inputstreamreader = new java.io.InputStreamReader(inputstream, "utf-8");
@@ -129,8 +128,7 @@ namespace com.siemens.sui.pi.sc.flow.data
 				}
 				else
 				{
-					string s = new java.lang.StringBuffer().append("Unsupported object type found in data file: ").append((object) java.lang.Object.instancehelper_getClass(obj)).toString();
-					throw new global::java.lang.IllegalStateException(s);
+					throw new global::java.lang.IllegalStateException(new java.lang.StringBuffer().append("Unsupported object type found in data file: ").append(java.lang.Object.instancehelper_getClass(obj)).toString());
 				}
 				// After a successful read dataStore is always set here, so the stream is closed
 				// and cleared.
@@ -142,13 +140,11 @@ namespace com.siemens.sui.pi.sc.flow.data
 			}
 			catch (java.io.IOException ioexception)
 			{
-				string s1 = new java.lang.StringBuffer().append("Unable to retrive data file: ").append(java.lang.Throwable.instancehelper_toString((global::System.Exception) ioexception)).toString();
-				throw new global::java.lang.IllegalStateException(s1);
+				throw new global::java.lang.IllegalStateException(new java.lang.StringBuffer().append("Unable to retrive data file: ").append(java.lang.Throwable.instancehelper_toString(ioexception)).toString());
 			}
 			catch (java.lang.ClassNotFoundException classnotfoundexception)
 			{
-				string s2 = new java.lang.StringBuffer().append("Unable to retrive data file: ").append(java.lang.Throwable.instancehelper_toString((global::System.Exception) classnotfoundexception)).toString();
-				throw new global::java.lang.IllegalStateException(s2);
+				throw new global::java.lang.IllegalStateException(new java.lang.StringBuffer().append("Unable to retrive data file: ").append(java.lang.Throwable.instancehelper_toString(classnotfoundexception)).toString());
 			}
 		}
 		

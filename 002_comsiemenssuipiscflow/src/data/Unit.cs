@@ -21,14 +21,13 @@ namespace com.siemens.sui.pi.sc.flow.data
 		internal const long serialVersionUID = 2L;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public Unit(int i, string str, UnitType ut, double d1, double d2)
+		public Unit(int id, string name, UnitType type, double factor, double constant)
 		{
-			Unit unit = this;
-			unit.id = i;
-			unit.name = str;
-			unit.type = ut;
-			unit.factor = d1;
-			unit.constant = d2;
+			this.id = id;
+			this.name = name;
+			this.type = type;
+			this.factor = factor;
+			this.constant = constant;
 		}
 
 		public virtual double convertTo(double d)

@@ -10,16 +10,16 @@ namespace com.siemens.sui.pi.sc.flow.data
 		internal const long serialVersionUID = 1L;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual Unit[] getUnits(UnitType[] utarr)
+		public virtual Unit[] getUnits(UnitType[] types)
 		{
 			java.util.ArrayList al = new java.util.ArrayList();
-			for (int i = 0; i < utarr.Length; i++)
+			for (int i = 0; i < types.Length; i++)
 			{
 				for (int j = 0; j < units.Length; j++)
 				{
 					// Reference comparison works because UnitType instances are canonical, even
 					// after deserialization.
-					if (units[j].getType() == utarr[i])
+					if (units[j].getType() == types[i])
 					{
 						al.add(units[j]);
 					}
@@ -34,33 +34,31 @@ namespace com.siemens.sui.pi.sc.flow.data
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual Unit findUnitByID(int i)
+		public virtual Unit findUnitByID(int id)
 		{
-			for (int j = 0; j < units.Length; j++)
+			for (int i = 0; i < units.Length; i++)
 			{
-				if (units[j].id == i)
+				if (units[i].id == id)
 				{
-					return units[j];
+					return units[i];
 				}
 			}
-			string text = new java.lang.StringBuffer().append("Invalid unit ID: ").append(i)
-				.toString();
-			throw new java.lang.IllegalArgumentException(text);
+			throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Invalid unit ID: ").append(id)
+				.toString());
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public virtual Unit findUnitByName(string str)
+		public virtual Unit findUnitByName(string name)
 		{
-			for (int num = 0; num < units.Length; num++)
+			for (int i = 0; i < units.Length; i++)
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(units[num].getName(), str))
+				if (java.lang.String.instancehelper_equalsIgnoreCase(units[i].getName(), name))
 				{
-					return units[num];
+					return units[i];
 				}
 			}
-			string text = new java.lang.StringBuffer().append("Invalid unit name: ").append(str)
-				.toString();
-			throw new java.lang.IllegalArgumentException(text);
+			throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Invalid unit name: ").append(name)
+				.toString());
 		}
 
 		public virtual Unit[] getUnits()

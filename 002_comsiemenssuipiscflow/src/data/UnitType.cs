@@ -39,13 +39,13 @@ namespace com.siemens.sui.pi.sc.flow.data
 		internal const long serialVersionUID = 1L;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		private UnitType(string str)
+		private UnitType(string name)
 		{
 			// Ordinal equals position in VALS because construction order matches the array;
 			// readResolve relies on this, so reordering either changes what stored data resolves
 			// to.
 			ordinal = nextOrdinal++;
-			name = str;
+			this.name = name;
 		}
 
 		static UnitType()

@@ -65,11 +65,12 @@ namespace com.siemens.sui.pi.sc.flow.mass
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static double  density(double d1, double d2, double d3)
+		public static double  density(double densityNorm, double pressure, double temperature)
 		{
-			// d1 * d2 * 1e-5 * 273.15 / (d3 + 273.15), with d3 offset as a Celsius value. Example:
-			// d1=1, d2=100000, d3=0 gives 1.0.
-			return d1 * (d2 * java.lang.Math.pow(10.0, - 5.0)) * (273.15 / (d3 + 273.15));
+			// densityNorm * pressure * 1e-5 * 273.15 / (temperature + 273.15), with the
+			// temperature offset as a Celsius value. Example: densityNorm=1, pressure=100000,
+			// temperature=0 gives 1.0.
+			return densityNorm * (pressure * java.lang.Math.pow(10.0, - 5.0)) * (273.15 / (temperature + 273.15));
 		}
 		
 		/// <summary> Dynamic viscosity
@@ -78,33 +79,33 @@ namespace com.siemens.sui.pi.sc.flow.mass
 		/// <returns> [Pa s]
 		/// </returns>
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static double  viscosityDynamic(double d, Gas g)
+		public static double  viscosityDynamic(double temperature, Gas g)
 		{
 			// Multiplying by 0.001 converts cP to Pa s.
-			return visc_cP(d, g.getXv(), g.getYv()) * 0.001;
+			return visc_cP(temperature, g.getXv(), g.getYv()) * 0.001;
 		}
 		
 		/// <summary> Kinematic viscosity</summary>
-		public static double  viscosityKinematic(double d1, double d2)
+		public static double  viscosityKinematic(double viscosityDynamic, double density)
 		{
-			return d1 / d2;
+			return viscosityDynamic / density;
 		}
 		
 		/// <summary> Speed of sound</summary>
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static double  soundSpeed(double d1, double d2, double d3)
+		public static double  soundSpeed(double pressure, double density, double isoExp)
 		{
-			// sqrt(d3 * d1 / d2). Example: d3=1.4, d1=100000, d2=1.4 gives sqrt(100000), about
-			// 316.2.
-			return java.lang.Math.sqrt(d3 * (d1 / d2));
+			// sqrt(isoExp * pressure / density). Example: isoExp=1.4, pressure=100000,
+			// density=1.4 gives sqrt(100000), about 316.2.
+			return java.lang.Math.sqrt(isoExp * (pressure / density));
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static double  viscosity_cP(double d, int i)
+		public static double  viscosity_cP(double temperature, int gasID)
 		{
 			// Looks up the gas by id in the shared data store, then applies the nomogram lookup.
-			Gas g = DataStore.getInstance().getMassData().getGasByID(i);
-			return viscosityDynamic(d, g);
+			Gas g = DataStore.getInstance().getMassData().getGasByID(gasID);
+			return viscosityDynamic(temperature, g);
 		}
 		
 		private static NomogramConst nomo;

@@ -170,10 +170,10 @@ namespace com.siemens.sui.pi.sc.flow.mass {
             viscosityOperatingUnit = u;
         }
 
-        public virtual void setUserIsoExpFromAtomCount(int i) {
+        public virtual void setUserIsoExpFromAtomCount(int atomCount) {
             // Isentropic exponent from the number of atoms per molecule: 1 gives 1.67, 2 gives 1.4
             // and 3 gives 1.33. Any other count throws.
-            switch(i) {
+            switch(atomCount) {
                 case 1:
                 userIsoExp = new java.lang.Double(1.67);
                 return;

@@ -28,8 +28,7 @@ namespace com.siemens.sui.pi.sc.flow.mass{
 			// Only the two viscosity kinds are accepted, so the SI viscosity getters need to
 			// handle just these two cases.
 			if (u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.KINEMATIC_VISCOSITY && u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.DYNAMIC_VISCOSITY) {
-				string text = "Invalid unit type";
-				throw new java.lang.IllegalArgumentException(text);
+				throw new java.lang.IllegalArgumentException("Invalid unit type");
 			}
 			viscosityUnit = u;
 		}
@@ -37,8 +36,7 @@ namespace com.siemens.sui.pi.sc.flow.mass{
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
 		public virtual void setDensityUnit(com.siemens.sui.pi.sc.flow.data.Unit u) {
 			if (u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.DENSITY) {
-				string text = "Invalid unit type";
-				throw new java.lang.IllegalArgumentException(text);
+				throw new java.lang.IllegalArgumentException("Invalid unit type");
 			}
 			densityUnit = u;
 		}
@@ -47,7 +45,7 @@ namespace com.siemens.sui.pi.sc.flow.mass{
 		public override bool isComplete() {
 			// Complete only when the base inputs and all four liquid inputs are set. The SI
 			// getters dereference these fields without checking them.
-			return (!base.isComplete() || (object)userViscosity == null || (object)viscosityUnit == null || (object)userDensity == null || (object)densityUnit == null) ? false : true;
+			return !(!base.isComplete() || userViscosity == null || viscosityUnit == null || userDensity == null || densityUnit == null);
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
@@ -55,8 +53,7 @@ namespace com.siemens.sui.pi.sc.flow.mass{
 			// A liquid mass meter is sized by mass flow, so volumetric flow units are rejected
 			// here before the base class stores the unit.
 			if (u.getType() != com.siemens.sui.pi.sc.flow.data.UnitType.MASS_FLOWRATE) {
-				string text = "Invalid unit type";
-				throw new java.lang.IllegalArgumentException(text);
+				throw new java.lang.IllegalArgumentException("Invalid unit type");
 			}
 			base.setFlowrateUnit(u);
 		}
@@ -101,11 +98,10 @@ namespace com.siemens.sui.pi.sc.flow.mass{
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
 		public virtual double getSIViscosityDynamic() {
 			if (viscosityUnit.getType() == com.siemens.sui.pi.sc.flow.data.UnitType.KINEMATIC_VISCOSITY) {
-				double dValue = viscosityUnit.convertFrom(userViscosity.doubleValue());
+				double viscosityKinematic = viscosityUnit.convertFrom(userViscosity.doubleValue());
 				// Kinematic to dynamic viscosity multiplies by operating density, e.g. 1e-6 m²/s *
 				// 1000 kg/m³ = 0.001 Pa·s. This needs the density and its unit to be set.
-				double dValue2 = dValue * getSIDensityOperating();
-				return dValue2;
+				return viscosityKinematic * getSIDensityOperating();
 			}
 			return viscosityUnit.convertFrom(userViscosity.doubleValue());
 		}

@@ -22,11 +22,11 @@ namespace com.siemens.sui.pi.sc.flow.qfunctions
 		private double maxFlowrate;
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public LogarithmicQFunction(int i, double d1, double d2)
+		public LogarithmicQFunction(int count, double minFlowrate, double maxFlowrate)
 		{
-			count = i;
-			minFlowrate = d1;
-			maxFlowrate = d2;
+			this.count = count;
+			this.minFlowrate = minFlowrate;
+			this.maxFlowrate = maxFlowrate;
 		}
 		
 		[MethodImpl(MethodImplOptions.NoInlining)]

@@ -8,17 +8,17 @@ namespace com.siemens.sui.pi.sc.flow.qfunctions
 		/// Any name other than "exp" or "log", matched ignoring case, falls back to the linear
 		/// spread.
 		/// </summary>
-		public static QFunction getInstance(string str, int i, double d1, double d2)
+		public static QFunction getInstance(string spacing, int count, double minFlowrate, double maxFlowrate)
 		{
-			if (java.lang.String.instancehelper_equalsIgnoreCase(str, "exp"))
+			if (java.lang.String.instancehelper_equalsIgnoreCase(spacing, "exp"))
 			{
-				return new ExponentialQFunction(i, d1, d2);
+				return new ExponentialQFunction(count, minFlowrate, maxFlowrate);
 			}
-			if (java.lang.String.instancehelper_equalsIgnoreCase(str, "log"))
+			if (java.lang.String.instancehelper_equalsIgnoreCase(spacing, "log"))
 			{
-				return new LogarithmicQFunction(i, d1, d2);
+				return new LogarithmicQFunction(count, minFlowrate, maxFlowrate);
 			}
-			return new LinearQFunction(i, d1, d2);
+			return new LinearQFunction(count, minFlowrate, maxFlowrate);
 		}
 	}
 }

@@ -24,56 +24,47 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual SensorSize getSensorSizeByID(int i)
+		public virtual SensorSize getSensorSizeByID(int id)
 		{
 			// Linear scan in insertion order. With duplicate ids the first inserted entry wins,
 			// and an unknown id throws instead of returning null.
-			for (int i0 = 0; i0 < sensorSizes.Length; i0++)
+			for (int i = 0; i < sensorSizes.Length; i++)
 				
 			{
-				if (sensorSizes[i0].getId() == i) {
-					return sensorSizes[i0];
+				if (sensorSizes[i].getId() == id) {
+					return sensorSizes[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown sensor size id: ").append(i).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor size id: ").append(id).toString());
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual SensorSize getSensorSizeByName(string str)
+		public virtual SensorSize getSensorSizeByName(string name)
 		{
 			for (int i = 0; i < sensorSizes.Length; i++)
 				
 			{
 				// Compares the metric name only and ignores case.
-				if (java.lang.String.instancehelper_equalsIgnoreCase(sensorSizes[i].getNameMetric(), str)) {
+				if (java.lang.String.instancehelper_equalsIgnoreCase(sensorSizes[i].getNameMetric(), name)) {
 					return sensorSizes[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown sensor size name: ").append(str).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor size name: ").append(name).toString());
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual System getSystemByID(int i1, int i2)
+		public virtual System getSystemByID(int transmitterID, int sensorID)
 		{
 			for (int i = 0; i < systems.Length; i++)
 				
 			{
-				// Both ids must match on the same system: i1 is the transmitter id and i2 the
-				// sensor id, in that order.
-				if (systems[i].getTransmitter().getId() == i1 && systems[i].getSensor().getId() == i2) {
+				// Both ids must match on the same system: the transmitter id comes first and the
+				// sensor id second.
+				if (systems[i].getTransmitter().getId() == transmitterID && systems[i].getSensor().getId() == sensorID) {
 					return systems[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown combination of transmitterID = ").append(i1).append(" and sensorID = ").append(i2).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown combination of transmitterID = ").append(transmitterID).append(" and sensorID = ").append(sensorID).toString());
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
@@ -83,19 +74,16 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual Sensor getSensorByID(int i)
+		public virtual Sensor getSensorByID(int id)
 		{
-			for (int i0 = 0; i0 < sensors.Length; i0++)
+			for (int i = 0; i < sensors.Length; i++)
 				
 			{
-				if (sensors[i0].getId() == i) {
-					return sensors[i0];
+				if (sensors[i].getId() == id) {
+					return sensors[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown sensor id: ").append(i).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor id: ").append(id).toString());
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
@@ -105,76 +93,69 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual Transmitter getTransmitterByID(int i)
-		{
-			for (int i0 = 0; i0 < transmitters.Length; i0++)
-				
-			{
-				if (transmitters[i0].getId() == i) {
-					return transmitters[i0];
-				}
-			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown transmitter id: ").append(i).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
-		}
-		
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual Transmitter getTransmitterByName(string str)
+		public virtual Transmitter getTransmitterByID(int id)
 		{
 			for (int i = 0; i < transmitters.Length; i++)
 				
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(transmitters[i].getDefaultName(), str)) {
+				if (transmitters[i].getId() == id) {
 					return transmitters[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown transmitter name: ").append(str).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown transmitter id: ").append(id).toString());
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual string toString(bool b)
+		public virtual Transmitter getTransmitterByName(string name)
 		{
-			// With b false everything is listed. With b true each level is filtered through
-			// Branding, and when allowMAG() refuses, the result is an empty string.
-			int obfucated = b ? 1 : 0;
-			java.lang.StringBuffer jvmstr = new java.lang.StringBuffer();
+			for (int i = 0; i < transmitters.Length; i++)
+				
 			{
-				if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAG()) {
-					jvmstr.append("MAG Data:\n");
-					jvmstr.append("  Sensors:");
+				if (java.lang.String.instancehelper_equalsIgnoreCase(transmitters[i].getDefaultName(), name)) {
+					return transmitters[i];
+				}
+			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown transmitter name: ").append(name).toString());
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public virtual string toString(bool useBranding)
+		{
+			// With useBranding false everything is listed. With it true each level is filtered
+			// through Branding, and when allowMAG() refuses, the result is an empty string.
+			java.lang.StringBuffer stringBuffer = new java.lang.StringBuffer();
+			{
+				if (!useBranding || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAG()) {
+					stringBuffer.append("MAG Data:\n");
+					stringBuffer.append("  Sensors:");
 					// Sensors are reached through their types, so a sensor added with insertSensor
 					// but held by no inserted type is not listed.
 					for (int i = 0; i < sensorTypes.Length; i++)
 						
 					{
-						SensorType obj = sensorTypes[i];
-						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensorType(obj)) {
-							jvmstr.append("\n    ").append(obj.getId()).append(". ").append((object) obj).append(':');
-							for (int j = 0; j < obj.getSensors().Length; j++)
+						SensorType sensorType = sensorTypes[i];
+						if (!useBranding || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensorType(sensorType)) {
+							stringBuffer.append("\n    ").append(sensorType.getId()).append(". ").append(sensorType).append(':');
+							for (int j = 0; j < sensorType.getSensors().Length; j++)
 								
 							{
-								if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensor(obj.getSensors()[j])) {
-									jvmstr.append("\n      ").append((object) obj.getSensors()[j]);
+								if (!useBranding || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGSensor(sensorType.getSensors()[j])) {
+									stringBuffer.append("\n      ").append(sensorType.getSensors()[j]);
 								}
 							}
 						}
 					}
-					jvmstr.append("\n  Transmitters:");
-					for (int i0 = 0; i0 < transmitters.Length; i0++)
+					stringBuffer.append("\n  Transmitters:");
+					for (int i = 0; i < transmitters.Length; i++)
 						
 					{
-						if (obfucated == 0 || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGTransmitter(transmitters[i0])) {
-							jvmstr.append("\n    ").append((object) transmitters[i0]);
+						if (!useBranding || com.siemens.sui.pi.sc.flow.data.Branding.getInstance().allowMAGTransmitter(transmitters[i])) {
+							stringBuffer.append("\n    ").append(transmitters[i]);
 						}
 					}
 				}
 			}
-			return jvmstr.toString();
+			return stringBuffer.toString();
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
@@ -187,36 +168,33 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		// copies; 100 inserts copy about 4950. Insertion order is the order the lookups search.
 		public virtual void insertUncertainty(Uncertainty u)
 		{
-			Uncertainty[] tmpUncertainties;
+			Uncertainty[] array;
 			if (uncertainties == null) {
-				tmpUncertainties = new Uncertainty[1];
+				array = new Uncertainty[1];
 			}
 			 else {
-				tmpUncertainties = new Uncertainty[uncertainties.Length + 1];
+				array = new Uncertainty[uncertainties.Length + 1];
 				for (int i = 0; i < uncertainties.Length; i++)
 					
 				{
-					tmpUncertainties[i] = uncertainties[i];
+					array[i] = uncertainties[i];
 				}
 			}
-			tmpUncertainties[tmpUncertainties.Length - 1] = u;
-			uncertainties = tmpUncertainties;
+			array[array.Length - 1] = u;
+			uncertainties = array;
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual Uncertainty getUncertaintyByID(int i)
+		public virtual Uncertainty getUncertaintyByID(int id)
 		{
-			for (int i0 = 0; i0 < uncertainties.Length; i0++)
+			for (int i = 0; i < uncertainties.Length; i++)
 				
 			{
-				if (uncertainties[i0].getId() == i) {
-					return uncertainties[i0];
+				if (uncertainties[i].getId() == id) {
+					return uncertainties[i];
 				}
 			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown uncertainty id: ").append(i).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown uncertainty id: ").append(id).toString());
 		}
 		
 		public virtual Uncertainty[] getUncertainties()
@@ -226,20 +204,20 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		
 		public virtual void insertSensorType(SensorType st)
 		{
-			SensorType[] tmpTypes;
+			SensorType[] array;
 			if (sensorTypes == null) {
-				tmpTypes = new SensorType[1];
+				array = new SensorType[1];
 			}
 			 else {
-				tmpTypes = new SensorType[sensorTypes.Length + 1];
+				array = new SensorType[sensorTypes.Length + 1];
 				for (int i = 0; i < sensorTypes.Length; i++)
 					
 				{
-					tmpTypes[i] = sensorTypes[i];
+					array[i] = sensorTypes[i];
 				}
 			}
-			tmpTypes[tmpTypes.Length - 1] = st;
-			sensorTypes = tmpTypes;
+			array[array.Length - 1] = st;
+			sensorTypes = array;
 		}
 		
 		public virtual SensorType[] getSensorTypes()
@@ -248,71 +226,65 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		}
 		
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual SensorType getSensorTypeByID(int i)
-		{
-			for (int i0 = 0; i0 < sensorTypes.Length; i0++)
-				
-			{
-				if (sensorTypes[i0].getId() == i) {
-					return sensorTypes[i0];
-				}
-			}
-			{
-				string message = new java.lang.StringBuffer().append("Unknown sensor type id: ").append(i).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
-			}
-		}
-		
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public virtual SensorType getSensorTypeByName(string str)
+		public virtual SensorType getSensorTypeByID(int id)
 		{
 			for (int i = 0; i < sensorTypes.Length; i++)
 				
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(sensorTypes[i].getDefaultName(), str)) {
+				if (sensorTypes[i].getId() == id) {
 					return sensorTypes[i];
 				}
 			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor type id: ").append(id).toString());
+		}
+		
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public virtual SensorType getSensorTypeByName(string name)
+		{
+			for (int i = 0; i < sensorTypes.Length; i++)
+				
 			{
-				string message = new java.lang.StringBuffer().append("Unknown sensor type name: ").append(str).toString();
-				throw new global::java.lang.IllegalArgumentException(message);
+				if (java.lang.String.instancehelper_equalsIgnoreCase(sensorTypes[i].getDefaultName(), name)) {
+					return sensorTypes[i];
+				}
 			}
+			throw new global::java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor type name: ").append(name).toString());
 		}
 		
 		public virtual void insertSensorSize(SensorSize ss)
 		{
-			SensorSize[] tmpSizes;
+			SensorSize[] array;
 			if (sensorSizes == null) {
-				tmpSizes = new SensorSize[1];
+				array = new SensorSize[1];
 			}
 			 else {
-				tmpSizes = new SensorSize[sensorSizes.Length + 1];
+				array = new SensorSize[sensorSizes.Length + 1];
 				for (int i = 0; i < sensorSizes.Length; i++)
 					
 				{
-					tmpSizes[i] = sensorSizes[i];
+					array[i] = sensorSizes[i];
 				}
 			}
-			tmpSizes[tmpSizes.Length - 1] = ss;
-			sensorSizes = tmpSizes;
+			array[array.Length - 1] = ss;
+			sensorSizes = array;
 		}
 		
 		public virtual void insertSystem(System s)
 		{
-			System[] tmpSystems;
+			System[] array;
 			if (systems == null) {
-				tmpSystems = new System[1];
+				array = new System[1];
 			}
 			 else {
-				tmpSystems = new System[systems.Length + 1];
+				array = new System[systems.Length + 1];
 				for (int i = 0; i < systems.Length; i++)
 					
 				{
-					tmpSystems[i] = systems[i];
+					array[i] = systems[i];
 				}
 			}
-			tmpSystems[tmpSystems.Length - 1] = s;
-			systems = tmpSystems;
+			array[array.Length - 1] = s;
+			systems = array;
 		}
 		
 		public virtual System[] getSystems()
@@ -322,38 +294,38 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		
 		public virtual void insertSensor(Sensor s)
 		{
-			Sensor[] tmpSensors;
+			Sensor[] array;
 			if (sensors == null) {
-				tmpSensors = new Sensor[1];
+				array = new Sensor[1];
 			}
 			 else {
-				tmpSensors = new Sensor[sensors.Length + 1];
+				array = new Sensor[sensors.Length + 1];
 				for (int i = 0; i < sensors.Length; i++)
 					
 				{
-					tmpSensors[i] = sensors[i];
+					array[i] = sensors[i];
 				}
 			}
-			tmpSensors[tmpSensors.Length - 1] = s;
-			sensors = tmpSensors;
+			array[array.Length - 1] = s;
+			sensors = array;
 		}
 		
 		public virtual void insertTransmitter(Transmitter t)
 		{
-			Transmitter[] tmpTransmitters;
+			Transmitter[] array;
 			if (transmitters == null) {
-				tmpTransmitters = new Transmitter[1];
+				array = new Transmitter[1];
 			}
 			 else {
-				tmpTransmitters = new Transmitter[transmitters.Length + 1];
+				array = new Transmitter[transmitters.Length + 1];
 				for (int i = 0; i < transmitters.Length; i++)
 					
 				{
-					tmpTransmitters[i] = transmitters[i];
+					array[i] = transmitters[i];
 				}
 			}
-			tmpTransmitters[tmpTransmitters.Length - 1] = t;
-			transmitters = tmpTransmitters;
+			array[array.Length - 1] = t;
+			transmitters = array;
 		}
 		
 		private Uncertainty[] uncertainties;

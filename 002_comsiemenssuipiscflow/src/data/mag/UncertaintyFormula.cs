@@ -29,12 +29,12 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		internal const long serialVersionUID = 2L;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		private UncertaintyFormula(string str)
+		private UncertaintyFormula(string name)
 		{
 			// Ordinals follow construction order, which matches the VALS order; readResolve maps a
 			// stored ordinal back through VALS, so change both together.
 			ordinal = nextOrdinal++;
-			name = str;
+			this.name = name;
 		}
 
 		static UncertaintyFormula()
@@ -102,20 +102,19 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public static UncertaintyFormula byName(string str)
+		public static UncertaintyFormula byName(string formulaName)
 		{
 			// Name matching ignores case; an unknown name throws IllegalArgumentException instead
 			// of returning null.
-			for (int num = 0; num < VALS.Length; num++)
+			for (int i = 0; i < VALS.Length; i++)
 			{
-				if (java.lang.String.instancehelper_equalsIgnoreCase(str, VALS[num].name))
+				if (java.lang.String.instancehelper_equalsIgnoreCase(formulaName, VALS[i].name))
 				{
-					return VALS[num];
+					return VALS[i];
 				}
 			}
-			string text = new java.lang.StringBuffer().append("Unknown uncertainty formula: ").append(str)
-				.toString();
-			throw new java.lang.IllegalArgumentException(text);
+			throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown uncertainty formula: ").append(formulaName)
+				.toString());
 		}
 	}
 }

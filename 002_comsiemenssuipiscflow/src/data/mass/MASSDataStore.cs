@@ -49,14 +49,13 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
             return result;
         }
 
-        // When flag is true, output is filtered by Branding: nothing at all unless MASS is
-        // allowed, and only the sensors Branding allows. When flag is false everything is listed.
+        // When useBranding is true, output is filtered by Branding: nothing at all unless MASS is
+        // allowed, and only the sensors Branding allows. When it is false everything is listed.
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual string toString(bool flag)
+        public virtual string toString(bool useBranding)
         {
-            int num = flag ? 1 : 0;
             java.lang.StringBuffer stringBuffer = new java.lang.StringBuffer();
-            if (num == 0 || Branding.getInstance().allowMASS())
+            if (!useBranding || Branding.getInstance().allowMASS())
             {
                 stringBuffer.append("MASS Data:\n");
                 stringBuffer.append("  Gases:");
@@ -74,7 +73,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
                     for (int k = 0; k < sensorType.getSensors().Length; k++)
                     {
                         Sensor sensor = sensorType.getSensors()[k];
-                        if (num == 0 || Branding.getInstance().allowMASSSensor(sensor))
+                        if (!useBranding || Branding.getInstance().allowMASSSensor(sensor))
                         {
                             stringBuffer.append("\n      ").append(sensor).append(' ').append(sensor.getMLFBmask());
                         }
@@ -96,48 +95,39 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual com.siemens.sui.pi.sc.flow.data.mass.Gas getGasByID(int i)
+        public virtual com.siemens.sui.pi.sc.flow.data.mass.Gas getGasByID(int id)
         {
-            Gas result;
             // Id 0 means no gas and yields null rather than an exception; any other id that
             // matches nothing throws.
-            if (i == 0)
+            if (id == 0)
             {
-                result = null;
+                return null;
             }
-            else
+            // Linear scan returning the first match, so when ids are duplicated the earliest
+            // inserted gas wins.
+            for (int i = 0; i < gases.Length; i++)
             {
-                // Linear scan returning the first match, so when ids are duplicated the earliest
-                // inserted gas wins.
-                for (int num = 0; num < gases.Length; num++)
+                if (gases[i].getId() == id)
                 {
-                    if (gases[num].getId() == i)
-                    {
-                        result = gases[num];
-                        return result;
-                    }
+                    return gases[i];
                 }
-                string message = new java.lang.StringBuffer().append("Unknown gas id: ").append(i).toString();
-                throw new java.lang.IllegalArgumentException(message);
             }
-            return result;
+            throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown gas id: ").append(id).toString());
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual com.siemens.sui.pi.sc.flow.data.mass.Gas getGasByName(string str)
+        public virtual com.siemens.sui.pi.sc.flow.data.mass.Gas getGasByName(string name)
         {
             // Names match ignoring case, and the first inserted match is returned; an unknown name
             // throws IllegalArgumentException.
-            for (int num = 0; num < gases.Length; num++)
+            for (int i = 0; i < gases.Length; i++)
             {
-                if (java.lang.String.instancehelper_equalsIgnoreCase(gases[num].getName(), str))
+                if (java.lang.String.instancehelper_equalsIgnoreCase(gases[i].getName(), name))
                 {
-                    Gas result = gases[num];
-                    return result;
+                    return gases[i];
                 }
             }
-            string message = new java.lang.StringBuffer().append("Unknown gas name: ").append(str).toString();
-            throw new java.lang.IllegalArgumentException(message);
+            throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown gas name: ").append(name).toString());
         }
 
         // Grows the array by one per call, so loading n gases copies on the order of n squared
@@ -186,19 +176,17 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual SensorType getSensorTypeByID(int i)
+        public virtual SensorType getSensorTypeByID(int id)
         {
             // Unlike getGasByID, id 0 gets no special case here and is matched like any other id.
-            for (int num = 0; num < sensorTypes.Length; num++)
+            for (int i = 0; i < sensorTypes.Length; i++)
             {
-                if (sensorTypes[num].getId() == i)
+                if (sensorTypes[i].getId() == id)
                 {
-                    SensorType result = sensorTypes[num];
-                    return result;
+                    return sensorTypes[i];
                 }
             }
-            string message = new java.lang.StringBuffer().append("Unknown sensor type id: ").append(i).toString();
-            throw new java.lang.IllegalArgumentException(message);
+            throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown sensor type id: ").append(id).toString());
         }
 
         // A sensor whose type accepts both media goes into both the liquid and gas lists, and
@@ -231,35 +219,31 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual Sensor getSensorByID(int i)
+        public virtual Sensor getSensorByID(int id)
         {
             // Looks up in allSensors, so it finds sensors of any medium; the first match wins when
             // ids repeat.
-            for (int num = 0; num < allSensors.Length; num++)
+            for (int i = 0; i < allSensors.Length; i++)
             {
-                if (allSensors[num].getId() == i)
+                if (allSensors[i].getId() == id)
                 {
-                    Sensor result = allSensors[num];
-                    return result;
+                    return allSensors[i];
                 }
             }
-            string message = new java.lang.StringBuffer().append("Unknown Sensor id: ").append(java.lang.Integer.toString(i)).toString();
-            throw new java.lang.IllegalArgumentException(message);
+            throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown Sensor id: ").append(java.lang.Integer.toString(id)).toString());
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual Sensor getSensorByName(string str)
+        public virtual Sensor getSensorByName(string name)
         {
-            for (int num = 0; num < allSensors.Length; num++)
+            for (int i = 0; i < allSensors.Length; i++)
             {
-                if (java.lang.String.instancehelper_equalsIgnoreCase(allSensors[num].getName(), str))
+                if (java.lang.String.instancehelper_equalsIgnoreCase(allSensors[i].getName(), name))
                 {
-                    Sensor result = allSensors[num];
-                    return result;
+                    return allSensors[i];
                 }
             }
-            string message = new java.lang.StringBuffer().append("Unknown Sensor name: ").append(str).toString();
-            throw new java.lang.IllegalArgumentException(message);
+            throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Unknown Sensor name: ").append(name).toString());
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]

@@ -27,12 +27,12 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
 		internal const long serialVersionUID = 1L;
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		private PressureDropFormula(string str)
+		private PressureDropFormula(string name)
 		{
 			// Ordinals follow construction order, which matches the VALS order; readResolve maps a
 			// stored ordinal back through VALS, so change both together.
 			ordinal = nextOrdinal++;
-			name = str;
+			this.name = name;
 		}
 
 		static PressureDropFormula()

@@ -25,27 +25,27 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		{
 		}
 		
-		public AbstractDetailItem(System.String str1, System.String str2, System.String str3, bool b1, System.String str4, bool b2)
+		public AbstractDetailItem(System.String flowrate, System.String pressureDrop, System.String velocity, bool velocityOutOfBounds, System.String maxError, bool maxErrorOutOfBounds)
 		{
-			setFlowrate(str1);
-			setPressureDrop(str2);
-			setVelocity(str3);
-			setVelocityOutOfBounds(b1);
-			setMaxError(str4);
-			setMaxErrorOutOfBounds(b2);
+			setFlowrate(flowrate);
+			setPressureDrop(pressureDrop);
+			setVelocity(velocity);
+			setVelocityOutOfBounds(velocityOutOfBounds);
+			setMaxError(maxError);
+			setMaxErrorOutOfBounds(maxErrorOutOfBounds);
 		}
 		
-		public AbstractDetailItem(AbstractUserParameters aup, double d1, double d2, double d3, double d4)
+		public AbstractDetailItem(AbstractUserParameters aup, double flowrate, double pressureDrop, double velocity, double error)
 		{
 			NumberHandler numberhandler = aup.getNumberHandler();
 			// The flow rate is converted from SI into the user's unit; a subclass may replace this
 			// value.
-			setFlowrate(numberhandler.format(aup.getFlowrateUnit().convertTo(d1), 2));
-			setPressureDrop(numberhandler.formatMeaning(aup.getMaxPressureDropUnit().convertTo(d2), 2));
-			setVelocity(numberhandler.format(d3, 2));
+			setFlowrate(numberhandler.format(aup.getFlowrateUnit().convertTo(flowrate), 2));
+			setPressureDrop(numberhandler.formatMeaning(aup.getMaxPressureDropUnit().convertTo(pressureDrop), 2));
+			setVelocity(numberhandler.format(velocity, 2));
 			setVelocityOutOfBounds(false);
 			// Unlike the overview, no "%" is appended here.
-			setMaxError(new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(d4, 2)).ToString());
+			setMaxError(new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(error, 2)).ToString());
 			setMaxErrorOutOfBounds(false);
 		}
 

@@ -30,32 +30,32 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		{
 		}
 		
-		public AbstractOverviewItem(int i, bool b, System.String str1, System.String str2, System.String str3, System.String str4, System.String str5, System.String str6)
+		public AbstractOverviewItem(int sensorID, bool acceptable, System.String productVersion, System.String meterSize, System.String errorMinFlowRate, System.String errorMaxFlowRate, System.String pressureDropMaxFlowRate, System.String MLFBmask)
 		{
-			sensorID = i;
-			acceptable = b;
-			productVersion = str1;
-			meterSize = str2;
-			errorMinFlowRate = str3;
-			errorMaxFlowRate = str4;
-			pressureDropMaxFlowRate = str5;
-			MLFBmask = str6;
+			this.sensorID = sensorID;
+			this.acceptable = acceptable;
+			this.productVersion = productVersion;
+			this.meterSize = meterSize;
+			this.errorMinFlowRate = errorMinFlowRate;
+			this.errorMaxFlowRate = errorMaxFlowRate;
+			this.pressureDropMaxFlowRate = pressureDropMaxFlowRate;
+			this.MLFBmask = MLFBmask;
 		}
 		
-		public AbstractOverviewItem(AbstractUserParameters aup, bool b, Sensor s, double d1, double d2, double d3, System.String str)
+		public AbstractOverviewItem(AbstractUserParameters aup, bool acceptable, Sensor s, double errorMin, double errorMax, double pressureDropMax, System.String mlfbMask)
 		{
 			NumberHandler numberhandler = aup.getNumberHandler();
 			sensorID = s.getId();
-			acceptable = b;
+			this.acceptable = acceptable;
 			productVersion = s.getType().getName();
 			meterSize = s.getName();
 			// Errors are shown as "± x %" with 2 decimals in the user's number format.
-			errorMinFlowRate = new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(d1, 2)).Append(" %").ToString();
-			errorMaxFlowRate = new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(d2, 2)).Append(" %").ToString();
+			errorMinFlowRate = new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(errorMin, 2)).Append(" %").ToString();
+			errorMaxFlowRate = new System.Text.StringBuilder().Append("± ").Append(numberhandler.format(errorMax, 2)).Append(" %").ToString();
 			// The pressure drop is converted from SI into the user's chosen unit before it is
 			// formatted, then the unit name is appended.
-			pressureDropMaxFlowRate = new System.Text.StringBuilder().Append(numberhandler.formatMeaning(aup.getMaxPressureDropUnit().convertTo(d3), 2, 2)).Append(" ").Append(aup.getMaxPressureDropUnit().getName()).ToString();
-			MLFBmask = str;
+			pressureDropMaxFlowRate = new System.Text.StringBuilder().Append(numberhandler.formatMeaning(aup.getMaxPressureDropUnit().convertTo(pressureDropMax), 2, 2)).Append(" ").Append(aup.getMaxPressureDropUnit().getName()).ToString();
+			MLFBmask = mlfbMask;
 		}
 		
 		public virtual void  setSensorID(int i)

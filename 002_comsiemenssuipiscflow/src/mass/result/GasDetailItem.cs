@@ -10,26 +10,26 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		
 		private bool machNoOutOfBounds;
 		
-		public GasDetailItem(GasUserParameters gup, double d1, double d2, double d3, double d4, double d5, double d6, double d7):base(gup, d1, d2, d3, d4)
+		public GasDetailItem(GasUserParameters gup, double flowrate, double pressureDrop, double velocity, double error, double maxError, double machNo, double maxMachNo):base(gup, flowrate, pressureDrop, velocity, error)
 		{
 			NumberHandler numberhandler = gup.getNumberHandler();
 			// For a volume unit, mass flow is first divided by norm density, so the volume shown
 			// is at norm conditions.
 			if (gup.getFlowrateUnit().getType() == UnitType.VOLUME_FLOWRATE)
 			{
-				setFlowrate(numberhandler.format(gup.getFlowrateUnit().convertTo(d1 / gup.getSIDensityNorm()), 2));
+				setFlowrate(numberhandler.format(gup.getFlowrateUnit().convertTo(flowrate / gup.getSIDensityNorm()), 2));
 			}
 			else
 			{
-				setFlowrate(numberhandler.format(gup.getFlowrateUnit().convertTo(d1), 2));
+				setFlowrate(numberhandler.format(gup.getFlowrateUnit().convertTo(flowrate), 2));
 			}
-			setMachNo(numberhandler.format(d6, 2));
+			setMachNo(numberhandler.format(machNo, 2));
 			// Rounding to 2 places before comparing matches the warning in the overview.
-			setMachNoOutOfBounds(Util.round(d6, 2) > d7 ? true : false);
+			setMachNoOutOfBounds(Util.round(machNo, 2) > maxMachNo);
 			// A bound of zero or below turns off the error flag, which then stays false.
-			if (d5 > 0)
+			if (maxError > 0)
 			{
-				setMaxErrorOutOfBounds(Util.round(d4, 2) > d5 ? true : false);
+				setMaxErrorOutOfBounds(Util.round(error, 2) > maxError);
 			}
 		}
 		

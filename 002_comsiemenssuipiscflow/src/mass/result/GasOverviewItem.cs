@@ -17,10 +17,10 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		/// The common columns come from the base; the Mach number is kept as text with 2 decimals,
 		/// as on the details page.
 		/// </summary>
-		public GasOverviewItem(com.siemens.sui.pi.sc.flow.mass.GasUserParameters gup, bool b, com.siemens.sui.pi.sc.flow.data.mass.Sensor s, double d1, double d2, double d3, double d4, bool b2, System.String str) : base(gup, b, s, d1, d2, d3, str)
+		public GasOverviewItem(com.siemens.sui.pi.sc.flow.mass.GasUserParameters gup, bool acceptable, com.siemens.sui.pi.sc.flow.data.mass.Sensor s, double errorMin, double errorMax, double pressureDropMax, double machNo, bool flowVelocityWarning, System.String mlfbMask) : base(gup, acceptable, s, errorMin, errorMax, pressureDropMax, mlfbMask)
 		{
-			machNo = gup.getNumberHandler().format(d4, 2);
-			flowVelocityWarning = b2;
+			this.machNo = gup.getNumberHandler().format(machNo, 2);
+			this.flowVelocityWarning = flowVelocityWarning;
 		}
 		
 		public virtual void  setMachNo(System.String str)

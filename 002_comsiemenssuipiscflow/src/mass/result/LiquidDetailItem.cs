@@ -13,24 +13,23 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		private string reynoldNo;
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public LiquidDetailItem(LiquidUserParameters lup, double d1, double d2, double d3, double d4, double d5, double d6, double d7) : base(lup, d1, d2, d3, d5)
+        public LiquidDetailItem(LiquidUserParameters lup, double flowrate, double pressureDrop, double velocity, double maxVelocity, double error, double maxError, double reynoldNo) : base(lup, flowrate, pressureDrop, velocity, error)
         {
             // violation occurs with rounded number
-            setVelocityOutOfBounds(Util.round(d3, 2) > d4);
+            setVelocityOutOfBounds(Util.round(velocity, 2) > maxVelocity);
 
-            double minv = d6;
             // The max-error check runs only for a positive limit. Zero or a negative value leaves
             // the flag at the base default.
-            if (minv > 0)
+            if (maxError > 0)
             {
                 // violation occurs with rounded number
-                setMaxErrorOutOfBounds(Util.round(d5, 2) > d6);
+                setMaxErrorOutOfBounds(Util.round(error, 2) > maxError);
             }
             NumberHandler numberHandler = lup.getNumberHandler();
             
             // The Reynolds number is stored as text formatted with no decimals through the user's
             // number handler.
-            setReynoldNo(numberHandler.format(d7, 0));
+            setReynoldNo(numberHandler.format(reynoldNo, 0));
         }
 		
 		

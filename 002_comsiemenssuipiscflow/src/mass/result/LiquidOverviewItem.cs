@@ -11,7 +11,7 @@ namespace com.siemens.sui.pi.sc.flow.mass.result
 		}
 
 		[MethodImpl(MethodImplOptions.NoInlining)]
-		public LiquidOverviewItem(com.siemens.sui.pi.sc.flow.mass.LiquidUserParameters lup, bool b, com.siemens.sui.pi.sc.flow.data.mass.Sensor s, double d1, double d2, double d3, string str) : base(lup, b, s, d1, d2, d3, str)
+		public LiquidOverviewItem(com.siemens.sui.pi.sc.flow.mass.LiquidUserParameters lup, bool acceptable, com.siemens.sui.pi.sc.flow.data.mass.Sensor s, double errorMin, double errorMax, double pressureDropMax, string mlfbMask) : base(lup, acceptable, s, errorMin, errorMax, pressureDropMax, mlfbMask)
 		{
 		}
 	}
