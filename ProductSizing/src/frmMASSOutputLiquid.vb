@@ -181,7 +181,7 @@ Friend Class frmMASSOutputLiquid
 		ShowTable(newScrollValue)
 	End Sub
 	
-	Private Sub vscrSensors_Scroll_Renamed(ByVal newScrollValue As Integer)
+	Private Sub vscrSensors_ThumbTrack(ByVal newScrollValue As Integer)
 		ShowTable(newScrollValue)
 	End Sub
 	
@@ -204,7 +204,7 @@ Friend Class frmMASSOutputLiquid
 	Private Sub vscrSensors_Scroll(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles vscrSensors.Scroll
 		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.ThumbTrack
-				vscrSensors_Scroll_Renamed(eventArgs.NewValue)
+				vscrSensors_ThumbTrack(eventArgs.NewValue)
 			Case System.Windows.Forms.ScrollEventType.EndScroll
 				vscrSensors_Change(eventArgs.NewValue)
 		End Select

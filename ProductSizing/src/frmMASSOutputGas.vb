@@ -253,7 +253,7 @@ Friend Class frmMASSOutputGas
         ShowTable(CShort(newScrollValue))
     End Sub
 
-    Private Sub vscrSensors_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub vscrSensors_ThumbTrack(ByVal newScrollValue As Integer)
         ShowTable(CShort(newScrollValue))
     End Sub
 
@@ -274,7 +274,7 @@ Friend Class frmMASSOutputGas
         ' do not redraw directly.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                vscrSensors_Scroll_Renamed(eventArgs.NewValue)
+                vscrSensors_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 vscrSensors_Change(eventArgs.NewValue)
         End Select
