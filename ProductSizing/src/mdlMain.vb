@@ -90,8 +90,8 @@ Module mdlMain
             If data Is Nothing Then
                 imgLogo.Visible = False
             Else
-                Dim ico As New System.Drawing.Bitmap(New MemoryStream(data))
-                imgLogo.Image = ico
+                Dim img As New System.Drawing.Bitmap(New MemoryStream(data))
+                imgLogo.Image = img
             End If
         End If
 
@@ -100,8 +100,8 @@ Module mdlMain
             If data Is Nothing Then
                 imgMAG.Visible = False
             Else
-                Dim ico As New System.Drawing.Bitmap(New MemoryStream(data))
-                imgMAG.Image = ico
+                Dim img As New System.Drawing.Bitmap(New MemoryStream(data))
+                imgMAG.Image = img
             End If
         End If
 
@@ -110,8 +110,8 @@ Module mdlMain
             If data Is Nothing Then
                 imgMASS.Visible = False
             Else
-                Dim ico As New System.Drawing.Bitmap(New MemoryStream(data))
-                imgMASS.Image = ico
+                Dim img As New System.Drawing.Bitmap(New MemoryStream(data))
+                imgMASS.Image = img
             End If
         End If
     End Sub

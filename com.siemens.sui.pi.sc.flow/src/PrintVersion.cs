@@ -46,9 +46,7 @@ namespace com.siemens.sui.pi.sc.flow
             com.siemens.sui.pi.sc.flow.data.Branding b = com.siemens.sui.pi.sc.flow.data.Branding.getInstance();
             java.lang.System.@out.println(new java.lang.StringBuffer().append("Branding: ").append(b.getCompanyName()).toString());
             DataStore ds = DataStore.getInstance();
-            // The explicit cast to object selects the general append overload for the revision
-            // date.
-            java.lang.System.@out.println(new java.lang.StringBuffer().append("Data revision: ").append((object)ds.getRevisionDate()).toString());
+            java.lang.System.@out.println(new java.lang.StringBuffer().append("Data revision: ").append(ds.getRevisionDate()).toString());
             java.lang.System.@out.println(new java.lang.StringBuffer().append("Version string: ").append(com.siemens.sui.pi.sc.flow.AbstractSizing.getVersion()).toString());
             
         }

@@ -1,7 +1,7 @@
 namespace com.siemens.sui.pi.sc.flow
 {
 	using java.io;
-	using _Map = java.util.Map;
+	using Map = java.util.Map;
 	using Locale = java.util.Locale;
 	using Modifiers = IKVM.Attributes.Modifiers;
 	using System.Runtime.CompilerServices;
@@ -29,7 +29,7 @@ namespace com.siemens.sui.pi.sc.flow
 		}
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public override void  setParameters(_Map m)
+		public override void  setParameters(Map m)
 		{
 			// The application type key is mandatory. Without it, no concrete sizer can be chosen.
 			if (!m.containsKey("MGWK_7MF1002_APPTYPE"))
@@ -64,14 +64,14 @@ namespace com.siemens.sui.pi.sc.flow
 
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-		public override _Map getOverview()
+		public override Map getOverview()
 		{
 			// setParameters must have run first, or no sizer exists.
 			return sizer.getOverview();
 		}
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public override _Map getDetails(_Map m)
+		public override Map getDetails(Map m)
 		{
 
 			return sizer.getDetails(m);

@@ -80,7 +80,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 		public override string ToString()
 		{
 			// The low-range absolute value is not included in the text.
-			return (new java.lang.StringBuffer()).append((object)this.formula).append("(").append(this.id).append(", ").append(this.relative).append(", ").append(this.absolute).append(")").toString();
+			return (new java.lang.StringBuffer()).append(this.formula).append("(").append(this.id).append(", ").append(this.relative).append(", ").append(this.absolute).append(")").toString();
 		}
 	}
 }
