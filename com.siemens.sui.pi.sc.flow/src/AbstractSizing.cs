@@ -44,28 +44,28 @@ namespace com.siemens.sui.pi.sc.flow
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual void setLocale(java.util.Locale l1, java.util.Locale l2, bool useLocale)
+        public virtual void setLocale(java.util.Locale inputLocale, java.util.Locale outputLocale, bool useLocale)
         {
             // When useLocale is false, the given locales are still stored and still choose the
             // language pack, but numbers are parsed and formatted with the JVM default locale.
-            inputLocale = l1;
-            outputLocale = l2;
+            this.inputLocale = inputLocale;
+            this.outputLocale = outputLocale;
             useLocaleForNumbers = useLocale;
             com.siemens.sui.pi.sc.flow.data.DataStore dataStore = com.siemens.sui.pi.sc.flow.data.DataStore.getInstance();
             if (useLocale)
             {
-                number = new NumberHandler(l1, l2);
+                number = new NumberHandler(inputLocale, outputLocale);
             }
             else
             {
                 number = new NumberHandler(java.util.Locale.getDefault(), java.util.Locale.getDefault());
             }
-            // The language pack follows the output locale l2; with no pack for it the call throws,
+            // The language pack follows the output locale; with no pack for it the call throws,
             // though fields set above stay changed.
-            lang = dataStore.getLanguagePacks().getLanguageByLocale(l2);
+            lang = dataStore.getLanguagePacks().getLanguageByLocale(outputLocale);
             if (lang == null)
             {
-                throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Missing languagePack for locale: ").append(l2).toString());
+                throw new java.lang.IllegalArgumentException(new java.lang.StringBuffer().append("Missing languagePack for locale: ").append(outputLocale).toString());
             }
         }
 
@@ -85,10 +85,10 @@ namespace com.siemens.sui.pi.sc.flow
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public virtual void setLocale(java.util.Locale l1, java.util.Locale l2)
+        public virtual void setLocale(java.util.Locale inputLocale, java.util.Locale outputLocale)
         {
             // The two-argument form always uses the locales for number handling.
-            setLocale(l1, l2, true);
+            setLocale(inputLocale, outputLocale, true);
         }
 
         public virtual void setDatabaseConnection(java.sql.Connection c)

@@ -19,12 +19,12 @@ namespace com.siemens.sui.pi.sc.flow
 		/// also passed to any sizer already present.
 		/// </summary>
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-		public override void  setLocale(java.util.Locale l1, java.util.Locale l2, bool useLocale)
+		public override void  setLocale(java.util.Locale inputLocale, java.util.Locale outputLocale, bool useLocale)
 		{
-			base.setLocale(l1, l2, useLocale);
+			base.setLocale(inputLocale, outputLocale, useLocale);
 			if (sizer != null)
 			{
-                sizer.setLocale(l1, l2, useLocale);
+                sizer.setLocale(inputLocale, outputLocale, useLocale);
 			}
 		}
 		

@@ -26,26 +26,26 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
         {
         }
 
-        // Returns a new array one longer than a with b appended; a null a is treated as empty,
-        // giving a one-element array. The input array is never modified.
-        private static Sensor[] insertSensor(Sensor[] a, Sensor b)
+        // Returns a new array one longer than sensors with sensor appended; a null array is treated
+        // as empty, giving a one-element array. The input array is never modified.
+        private static Sensor[] insertSensor(Sensor[] sensors, Sensor sensor)
         {
             Sensor[] result;
-            if (a == null)
+            if (sensors == null)
             {
                 result = new Sensor[1];
             }
             else
             {
-                result = new Sensor[a.Length + 1];
-                for (int i = 0; i < a.Length; i++)
+                result = new Sensor[sensors.Length + 1];
+                for (int i = 0; i < sensors.Length; i++)
                 {
-                    result[i] = a[i];
+                    result[i] = sensors[i];
                 }
             }
             // The new element always goes in the last slot, so insertion order is preserved, e.g.
             // [s1, s2] plus s3 gives [s1, s2, s3].
-            result[result.Length - 1] = b;
+            result[result.Length - 1] = sensor;
             return result;
         }
 

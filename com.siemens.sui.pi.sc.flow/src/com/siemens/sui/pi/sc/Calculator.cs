@@ -6,8 +6,8 @@ namespace com.siemens.sui.pi.sc
 	/// </summary>
 	public interface Calculator
 	{
-		void setLocale(java.util.Locale l1, java.util.Locale l2);
-		void setLocale(java.util.Locale l1, java.util.Locale l2, bool b);
+		void setLocale(java.util.Locale inputLocale, java.util.Locale outputLocale);
+		void setLocale(java.util.Locale inputLocale, java.util.Locale outputLocale, bool useLocale);
 		void setParameters(java.util.Map m);
 		void setDatabaseConnection(java.sql.Connection c);
 		java.util.Map getOverview();
