@@ -8,7 +8,7 @@ namespace com.siemens.sui.pi.sc.flow
     /// language pack, and loads the introduction text once.
     /// </summary>
     [Implements(new string[] { "com.siemens.sui.pi.sc.Calculator" })]
-    [SourceFile((string)null)]
+    [SourceFile(null)]
     public abstract class AbstractSizing : java.lang.Object, Calculator
     {
         protected internal java.util.Locale inputLocale;

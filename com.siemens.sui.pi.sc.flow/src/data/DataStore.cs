@@ -10,7 +10,7 @@ namespace com.siemens.sui.pi.sc.flow.data
     /// packs. It is serialized as one object.
     /// </summary>
     [Implements(new string[] { "java.io.Serializable" })]
-    [SourceFile((string)null)]
+    [SourceFile(null)]
     public class DataStore : java.lang.Object, java.io.Serializable.__Interface
     {
         private java.util.Date revisionDate;

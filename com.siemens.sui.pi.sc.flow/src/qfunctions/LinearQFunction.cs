@@ -17,12 +17,12 @@ namespace com.siemens.sui.pi.sc.flow.qfunctions
 			minFlowrate = minFlow;
 			// Width of one interval, e.g. 10 intervals over 0..100 gives dQ = 10, so get(0) is 0
 			// and get(10) is 100.
-			dQ = (maxFlow - minFlow) / (double)numIntervals;
+			dQ = (maxFlow - minFlow) / numIntervals;
 		}
 
 		public double get(int i)
 		{
-			return minFlowrate + dQ * (double)i;
+			return minFlowrate + dQ * i;
 		}
 	}
 }

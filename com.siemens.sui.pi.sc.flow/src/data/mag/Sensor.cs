@@ -79,7 +79,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mag
 			if (java.lang.Object.instancehelper_equals(objClass, sensorClass))
 			{
 				Sensor other = (Sensor) obj;
-				return (id != other.id?0:1) != 0;
+				return id == other.id;
 			}
 			else
 				return base.equals(obj);

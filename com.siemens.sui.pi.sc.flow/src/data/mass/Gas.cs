@@ -7,7 +7,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
     /// Serializable gas record holding the names, id and physical properties used in sizing.
     /// </summary>
     [Implements(new string[] { "java.io.Serializable" })]
-    [SourceFile((string)null)]
+    [SourceFile(null)]
     public class Gas : java.lang.Object, java.io.Serializable.__Interface
     {
         private string name;

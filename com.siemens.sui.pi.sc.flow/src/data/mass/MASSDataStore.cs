@@ -9,7 +9,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
     /// toString throw on an empty store.
     /// </summary>
     [Implements(new string[] { "java.io.Serializable" })]
-    [SourceFile((string)null)]
+    [SourceFile(null)]
     public class MASSDataStore : java.lang.Object, java.io.Serializable.__Interface
     {
         private com.siemens.sui.pi.sc.flow.data.mass.NomogramConst nomogramConst;

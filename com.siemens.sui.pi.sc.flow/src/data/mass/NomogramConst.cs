@@ -7,7 +7,7 @@ namespace com.siemens.sui.pi.sc.flow.data.mass
     /// Plain serializable holder for the nomogram constants; every field defaults to 0.0 until its
     /// setter is called.
     /// </summary>
-    [SourceFile((string)null)]
+    [SourceFile(null)]
     [Implements(new string[] { "java.io.Serializable" })]
     public class NomogramConst : java.lang.Object, java.io.Serializable.__Interface
     {
